@@ -1,0 +1,241 @@
+Imports System.IO
+Imports System.Text
+
+Namespace GeneralFuncs
+Public Class general
+
+
+    Public Function DeleteFilesInsideFolder(ByVal target_folder_path As String)
+        Dim fun_result = Nothing
+        Dim MyFiles() As String
+        MyFiles = Directory.GetFiles(target_folder_path)
+        Dim Cfile = ""
+        ' A failed delete is ignored so the remaining files are still tried; subfolders are not
+        ' touched.
+        For Each Cfile In MyFiles
+            Try
+                File.Delete(Cfile)
+            Catch ex As Exception
+            End Try
+        Next
+        Return fun_result
+    End Function
+
+    Public Function CreateNewFolder(ByVal target_folder_path_and_Name As String)
+        Dim fun_result = Nothing
+        Try
+            If Not Directory.Exists(target_folder_path_and_Name) Then
+                ' Missing parent folders are created as well.
+                Directory.CreateDirectory(target_folder_path_and_Name)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Folder Creation Error")
+        End Try
+
+        Return fun_result
+    End Function
+
+
+    Public Function CountFilesInFolder(ByVal target_folder_path As String, ByVal file_extension As String)
+        Dim fun_result = Nothing
+        Try
+            Dim tbcount = 0
+            If Directory.Exists(target_folder_path) Then
+                ' file_extension is a search pattern such as "*.csv"; a missing folder gives 0, an
+                ' error gives Nothing.
+                tbcount = (Directory.GetFiles(target_folder_path, file_extension)).Count
+            End If
+            fun_result = tbcount
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+        End Try
+        Return fun_result
+    End Function
+
+
+    Public Function randomcolor() As Color
+        Dim fun_result As Color
+
+
+        Dim r As New Random
+        Dim colors As New List(Of Color)
+        colors.Add(Color.AliceBlue)
+        colors.Add(Color.AntiqueWhite)
+        colors.Add(Color.WhiteSmoke)
+        colors.Add(Color.Lavender)
+        colors.Add(Color.Beige)
+        colors.Add(Color.Bisque)
+        colors.Add(Color.WhiteSmoke)
+
+        ' WhiteSmoke is listed twice, so it is picked 2 times in 7.
+        fun_result = colors(r.Next(0, colors.Count))
+
+        Return fun_result
+    End Function
+
+    Function subExportDGVToCSV(ByVal strExportFileName As String, ByVal DataGridView As DataGridView, Optional ByVal blnWriteColumnHeaderNames As Boolean = False, Optional ByVal strDelimiterType As String = ",") As Object
+        Dim functionReturnValue As Object = Nothing
+        Dim writer As StreamWriter
+        Dim col As Integer
+        Dim row As Integer
+        Dim colMax As Integer
+        Dim strLine As String
+        Dim strDelimiter As String
+
+        ' An existing file of this name is overwritten.
+        writer = File.CreateText(strExportFileName)
+
+        strDelimiter = strDelimiterType 'Default = Comma
+
+
+        colMax = DataGridView.Columns.Count - 1
+        strLine = ""
+
+        'Optionally, use the first line of the CSV file for the column header names.
+
+        If blnWriteColumnHeaderNames Then
+            For col = 0 To colMax
+                ' The delimiter is removed from header text so it cannot shift columns.
+                strLine = strLine & Replace(DataGridView.Columns(col).HeaderText, strDelimiter, "") & IIf(col < colMax, strDelimiter, "")
+            Next
+            writer.WriteLine(strLine)
+        End If
+
+        'Write out all the records row by row
+
+        For row = 0 To DataGridView.Rows.Count - 1
+            strLine = ""
+            For col = 0 To colMax
+                strLine = strLine & Replace(DataGridView.Rows(row).Cells(col).Value, strDelimiter, "") & IIf(col < colMax, strDelimiter, "")
+            Next col
+            writer.WriteLine(strLine)
+        Next
+        writer.Close()
+        MsgBox("Exported to: " & strExportFileName, MsgBoxStyle.Information)
+        Return functionReturnValue
+    End Function
+
+    Function SaveGridData(ByRef ThisGrid As DataGridView, ByVal Filename As String) As Object
+        Dim functionReturnValue As Object = Nothing
+        ' SelectAll only reaches every cell when MultiSelect is on.
+        ThisGrid.MultiSelect = True 'select all cells
+        ThisGrid.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
+        ThisGrid.SelectAll() 'select all rows
+        ' Trimming the trailing line break keeps LoadGridData from adding an empty last row.
+        IO.File.WriteAllText(Filename, ThisGrid.GetClipboardContent().GetText().TrimEnd()) ' remove trailing whitespace
+        ThisGrid.ClearSelection()
+        Return functionReturnValue
+    End Function
+
+    Function LoadGridData(ByRef ThisGrid As DataGridView, ByVal Filename As String) As Object
+        Dim functionReturnValue As Object = Nothing
+        ThisGrid.Rows.Clear()
+        ' Rows are split on the same line break and tabs that SaveGridData writes, so the two
+        ' round-trip.
+        For Each row As String In My.Computer.FileSystem.ReadAllText(Filename).Split({Environment.NewLine}, StringSplitOptions.None)
+            ThisGrid.Rows.Add(Split(row, vbTab))
+        Next
+        Return functionReturnValue
+    End Function
+
+    Function ImportCsvToDataGrid(ByVal dg As DataGridView, ByVal Fname As String) As Object
+        Dim functionReturnValue As Object = Nothing
+        ' The file is read as ASCII.
+        Dim reader As StreamReader = New StreamReader(Fname, System.Text.Encoding.ASCII)
+        Dim s As String = ""
+        Dim linecount As Integer = Nothing
+
+
+        Do While reader.Peek <> -1
+            ' The first line is treated as a header and skipped; every comma splits a field, with
+            ' no quote handling.
+            If linecount > 0 Then
+                s = reader.ReadLine
+                Dim arrWords() As String = Split(s, ",")
+                dg.Rows.Add(arrWords)
+            Else
+                s = reader.ReadLine
+            End If
+            linecount += 1
+        Loop
+        reader.Close()
+
+        Return functionReturnValue
+    End Function
+
+    Function CopyDataGridViewToClipboard(ByRef dgv As DataGridView) As Object
+        Dim functionReturnValue As Object = Nothing
+        Dim s As String = ""
+        ' Needs at least one visible column; with none, col is Nothing and the next line throws.
+        Dim col As DataGridViewColumn = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+        Do
+            s &= col.HeaderText & Chr(9)
+            col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
+        Loop While col IsNot Nothing
+        ' Drops the tab after the last header.
+        s = s.Substring(0, s.Length - 1)
+        s &= Environment.NewLine
+
+        For Each row As DataGridViewRow In dgv.Rows
+            col = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+
+            Do
+                If (row.Cells(col.Index).Value IsNot Nothing) Then
+                    s &= row.Cells(col.Index).Value.ToString
+                End If
+                s &= Chr(9)
+                col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
+                If col Is Nothing Then
+                    Exit Do
+                End If
+            Loop
+            ' Drops the tab after the last cell of the row.
+            s = s.Substring(0, s.Length - 1)
+            s &= Environment.NewLine
+        Next
+        Dim da As DataObject = New DataObject
+        da.SetText(s)
+        ' True keeps the text on the clipboard after the application exits.
+        Clipboard.SetDataObject(da, True)
+        MsgBox("Copied to Clipboard!", vbInformation, "Copy")
+
+        Return functionReturnValue
+    End Function
+
+    Public Function FormatMyNumber(No As Object, Optional ByVal n_dec As Integer = 3) As String
+
+        Dim fun_result As String = Nothing
+
+        ' Values of 1 and above get n_dec decimals; anything below 1, including zero and
+        ' negatives, is shown in scientific form, e.g. 0.5 gives "5.00E-01".
+        If No > 1 Then
+            fun_result = FormatNumber(No, n_dec)
+        ElseIf No < 1 Then
+            fun_result = Format(No, "Scientific")
+        Else
+            fun_result = FormatNumber(No, n_dec)
+        End If
+
+        Return fun_result
+
+    End Function
+
+    Public Function GenerateUniqueID()
+        Dim fun_result = Nothing
+        ' "N" gives 32 hex digits with no hyphens.
+        fun_result = System.Guid.NewGuid().ToString("N")
+        Return fun_result
+    End Function
+
+    Public Function RemoveGUID_FromString(ByVal str As String)
+        Dim fun_result = Nothing
+        ' Takes the text between the first and second underscore, so "a_b_c" gives "b"; input
+        ' without an underscore throws.
+        fun_result = str.Split(New Char() {CChar("_")})(1)
+        Return fun_result
+
+    End Function
+
+End Class
+
+End Namespace

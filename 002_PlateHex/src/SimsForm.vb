@@ -1,0 +1,142 @@
+Option Strict Off
+Option Explicit On
+Imports System.IO
+Imports Microsoft.VisualBasic.ControlChars
+Imports FSerializor
+
+Public Class SimsForm
+    Private Sub SimsForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        On Error Resume Next
+        Me.MdiParent = SoftwareMainForm
+    End Sub
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click
+        On Error Resume Next
+        Dim resp As MsgBoxResult = MsgBox("Do you want to close this window and delete all cases in the list box?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "Cases List")
+        If resp = MsgBoxResult.Yes Then
+            Dim CSelection As String
+            CSelection = CasesListBox.SelectedItem
+            Dim textFile As String
+            For Each textFile In Directory.GetDirectories(Application.StartupPath & "\Sims\")
+                ' The recursive delete removes every case folder with its contents. Files placed
+                ' directly in Sims are kept.
+                Directory.Delete(textFile, True)
+            Next
+            Close()
+        Else
+        End If
+    End Sub
+    Private Sub AddtoCasesButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddtoCasesButton.Click
+        Try
+            If CaseNameTextBox.Text = Nothing Or CaseNameTextBox.Text = "" Then
+                MsgBox("Please Enter case name", MsgBoxStyle.Critical, "Case name required")
+                Exit Sub
+            End If
+            AddCaseToGrid(MultiCaseDisplayForm.DataGridView1, CaseNameTextBox.Text)
+            FormatDataGridView(MultiCaseDisplayForm.DataGridView1)
+
+            Dim Csname As String
+            Csname = Application.StartupPath & "\Sims\"
+            ' Each case is a folder under Sims named after the case. All three forms save into
+            ' that same folder under the same name, and loading reads them back in the same order.
+            Save_form_Serialize(FormMain, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
+            Save_form_Serialize(SpecForm, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
+            Save_form_Serialize(Spec2Form, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
+            MultiCaseDisplayForm.CasesComboBox.Items.Add(CaseNameTextBox.Text)
+            CasesListBox.Items.Clear()
+            Dim textFile As String
+            ' The list is rebuilt from the folders on disk, so it shows every saved case in the
+            ' order GetDirectories returns them.
+            For Each textFile In Directory.GetDirectories(Application.StartupPath & "\Sims\")
+
+                Dim fileInfo As New IO.DirectoryInfo(textFile)
+                Me.CasesListBox.Items.Add(fileInfo.Name)
+            Next
+            CaseNameTextBox.Clear()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub RefreshButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshButton.Click
+
+        CasesListBox.Items.Clear()
+        msgLabel.Text = ""
+        Dim textFile As String
+        For Each textFile In Directory.GetDirectories(Application.StartupPath & "\Sims\")
+
+            Dim fileInfo As New IO.DirectoryInfo(textFile)
+            Me.CasesListBox.Items.Add(fileInfo.Name)
+        Next
+    End Sub
+
+    Private Sub CasesListBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CasesListBox.SelectedIndexChanged
+        On Error Resume Next
+
+        If CasesListBox.Items.Count > 0 Then
+            CaseNameTextBox.Text = CasesListBox.Text
+            Dim Csname As String
+            Csname = Application.StartupPath & "\Sims\"
+            Load_form_DeSerialize(FormMain, Csname & CasesListBox.Text, CaseNameTextBox.Text)
+            Load_form_DeSerialize(SpecForm, Csname & CasesListBox.Text, CaseNameTextBox.Text)
+            Load_form_DeSerialize(Spec2Form, Csname & CasesListBox.Text, CaseNameTextBox.Text)
+
+            ' The temperature unit globals are restored from the loaded label. Any other label
+            ' text leaves them at their previous values.
+            If SpecForm.TempLabel.Text = "'C" Then
+                UnitIsKilven = False
+                UnitIsCel = True
+                TemperatureUnit = "'C"
+            ElseIf SpecForm.TempLabel.Text = "'K" Then
+                UnitIsKilven = True
+                UnitIsCel = False
+                TemperatureUnit = "'K"
+            ElseIf SpecForm.TempLabel.Text = "'F" Then
+                UnitIsKilven = False
+                UnitIsCel = False
+                TemperatureUnit = "'F"
+            End If
+            msgLabel.Visible = True
+            msgLabel.Text = CasesListBox.Text & " inputs have been loaded successfully to input screen"
+        Else
+
+        End If
+
+    End Sub
+
+    Private Sub DeleteSelectedButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteSelectedButton.Click
+        On Error Resume Next
+        If CasesListBox.SelectedIndex < 0 Then Exit Sub
+        Dim resp As MsgBoxResult = MsgBox("Do you want to delete " & CasesListBox.Text & " from your case list?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "Cases List")
+        If resp = MsgBoxResult.Yes Then
+            Dim CSelection As String
+            ' The name is kept here because the list text changes once the item is removed.
+            CSelection = CasesListBox.Text
+
+            Dim UFolder As String = Application.StartupPath & "\Sims\" & CSelection
+            If Directory.Exists(UFolder) Then
+                Dim sFile As String
+                For Each sFile In Directory.GetFiles(UFolder)
+                    File.Delete(sFile)
+                Next
+                ' Only files are removed before this non-recursive delete, so a case folder with
+                ' subfolders stays on disk. Errors are swallowed by On Error Resume Next.
+                System.IO.Directory.Delete(UFolder)
+            End If
+
+            If MultiCaseDisplayForm.Visible = True Then
+                MultiCaseDisplayForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullColumnSelect
+                Dim ix As Integer = CasesListBox.SelectedIndex + 1
+                ' The grid keeps each case in column list index + 1, since its first column holds
+                ' no case. Both lists must stay in the same order for this to pick the right
+                ' column.
+                MultiCaseDisplayForm.DataGridView1.Columns.RemoveAt(ix)
+                MultiCaseDisplayForm.CasesComboBox.Items.Remove(CSelection)
+                MultiCaseDisplayForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            End If
+
+            ' The list item is removed last because the column index above is read from
+            ' SelectedIndex. Removing the item first would change that index.
+            CasesListBox.Items.RemoveAt(CasesListBox.SelectedIndex)
+        Else
+        End If
+    End Sub
+End Class

@@ -1,0 +1,34 @@
+Public Class dbpath
+    Private Sub dbpath_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' If dblocation.txt is missing or unreadable, the box stays empty and the form still
+        ' opens.
+        On Error Resume Next
+        Me.MdiParent = SoftwareMainForm
+        Dim reader As New System.IO.StreamReader(Application.StartupPath & "\dblocation.txt")
+        ' Only the first line comes back, though saving writes the whole multiline box.
+        Me.PathTextBox.Text = reader.ReadLine
+        reader.Close()
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        On Error Resume Next
+        OpenFileDialog1.Filter = "exe File (*.exe)|*.exe|All Files (*.*)|*.*"
+        OpenFileDialog1.InitialDirectory = Application.StartupPath
+        ' On Cancel the box gets the dialog's current FileName, at first "Property database.exe".
+        OpenFileDialog1.ShowDialog()
+        PathTextBox.Text = OpenFileDialog1.FileName
+        PathTextBox.Text = OpenFileDialog1.FileName
+    End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        On Error Resume Next
+        Dim writer As New System.IO.StreamWriter(Application.StartupPath & "\dblocation.txt")
+        writer.WriteLine(Me.PathTextBox.Text)
+        writer.Close()
+        MsgBox("Saved!", vbInformation)
+    End Sub
+
+    Private Sub CloseButton_Click(sender As System.Object, e As System.EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
+End Class

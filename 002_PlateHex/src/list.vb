@@ -1,0 +1,168 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+Imports System.IO
+Module list
+	''' <summary>
+	''' Win32 list box message that sets the width, in pixels, that the box can scroll horizontally.
+	''' </summary>
+	Public Const LB_SETHORIZONTALEXTENT As Integer = &H194
+	Public Result As String
+	Public num As String
+	Function LoadListFromFile(ByRef SourceFile As String, ByRef ToFormList As System.Windows.Forms.ListBox) As Object
+		Dim TextIn As String
+		Dim Filnr As Short
+		
+		Dim prevString As Object
+		prevString = Nothing
+		
+		ToFormList.Items.Clear()
+		
+		On Error GoTo list_Renamed
+		
+		' FreeFile gives an unused file number, which stays taken until FileClose releases it.
+		Filnr = FreeFile()
+        FileOpen(Filnr, SourceFile, OpenMode.Input)
+        Do While EOF(Filnr) = False
+			TextIn = LineInput(Filnr)
+			' prevString always stays Nothing, and VB compares Nothing as an empty string, so only
+			' blank lines are skipped and repeated lines are all kept.
+			If TextIn <> prevString Then ToFormList.Items.Add(TextIn)
+		Loop 
+		FileClose(Filnr)
+		
+		Exit Function
+' Error 51 is cleared, and for any error Resume Next continues at the statement after the one that
+' failed, so no error reaches the caller.
+list_Renamed: 
+        Select Case Err.Number
+            Case 51
+                Err.Clear()
+        End Select
+
+        Resume Next
+		
+	End Function
+	
+	Function SaveListToFile(ByVal strPrintToFile As String, ByRef lstFormList As System.Windows.Forms.ListBox) As Object
+		Dim textout As StreamWriter
+		Dim Index As Integer
+		On Error Resume Next
+        ' The True argument opens the file for appending, so entries go after any existing
+        ' contents instead of replacing them.
+        textout = New StreamWriter(strPrintToFile, True)
+		For Index = 0 To lstFormList.Items.Count - 1
+			textout.WriteLine(lstFormList.Items(Index))
+		Next 
+        textout.Close()
+    End Function
+	
+	Function Loadcombo(ByRef SourceFile As String, ByRef ToFormList As System.Windows.Forms.ComboBox) As Object
+		Dim TextIn As String
+		Dim filenr As Short
+		
+        Dim prevString As Object
+        prevString = Nothing
+		
+		ToFormList.Items.Clear()
+		
+		On Error GoTo list_Renamed
+		
+		filenr = FreeFile()
+        FileOpen(filenr, SourceFile, OpenMode.Input)
+        Do While EOF(filenr) = False
+			TextIn = LineInput(filenr)
+			If TextIn <> prevString Then ToFormList.Items.Add(TextIn)
+		Loop 
+		FileClose(filenr)
+		
+		Exit Function
+list_Renamed: 
+        Select Case Err.Number
+            Case 51
+                Err.Clear()
+        End Select
+
+        Resume Next
+		
+	End Function
+	
+	Function Savecombo(ByVal strPrintToFile As String, ByRef lstFormList As System.Windows.Forms.ComboBox, Optional ByVal blnClearList As Boolean = False) As Object
+		Dim textout As StreamWriter
+		Dim Index As Integer
+		On Error Resume Next
+        textout = New StreamWriter(strPrintToFile, True)
+		For Index = 0 To lstFormList.Items.Count - 1
+			textout.WriteLine(lstFormList.Items(Index))
+		Next 
+        textout.Close()
+	End Function
+	
+    Function LoadListFromFile2(ByRef SourceFile As String, ByRef ToFormList As System.Windows.Forms.ListBox, ByRef pbar As System.Windows.Forms.ProgressBar) As Object
+        Dim TextIn As String
+        Dim FNum As Short
+
+        Dim prevString As String
+        prevString = Nothing
+
+        ToFormList.Items.Clear()
+
+        On Error GoTo list
+
+        FNum = FreeFile()
+        FileOpen(FNum, SourceFile, OpenMode.Input)
+        pbar.Maximum = (EOF(FNum))
+        Do While EOF(FNum) = False
+            TextIn = LineInput(FNum)
+            If TextIn <> prevString Then
+                ToFormList.Items.Add(TextIn)
+                pbar.Value = ((ToFormList.Items.Count + 1) / pbar.Maximum) ' increase the progress bar
+            End If
+        Loop
+        FileClose(FNum)
+
+        Exit Function
+list:
+        Select Case Err.Number
+            Case 51
+                Err.Clear()
+        End Select
+
+        Resume Next
+    End Function
+    Function LoadListFromFile3(ByRef SourceFile As String, ByRef ToFormList As System.Windows.Forms.ListBox, ByRef pbar As System.Windows.Forms.ProgressBar) As Object
+        Dim TextIn As String
+        Dim FNum As Short
+
+        Dim prevString As String
+        prevString = Nothing
+
+        ToFormList.Items.Clear()
+
+        On Error GoTo list
+
+        FNum = FreeFile()
+        FileOpen(FNum, SourceFile, OpenMode.Input)
+        pbar.Maximum = (EOF(FNum))
+        Do While EOF(FNum) = False
+            TextIn = LineInput(FNum)
+            If TextIn <> prevString Then
+                ' Val reads the leading number and gives 0 for text that has none; Scientific
+                ' keeps two decimals, so 1500 becomes 1.50E+03.
+                ToFormList.Items.Add(Format(Val(TextIn), "Scientific"))
+                pbar.Value = (ToFormList.Items.Count + 1) / 200 ' increase the progress bar
+            End If
+        Loop
+        FileClose(FNum)
+
+        Exit Function
+list:
+        Select Case Err.Number
+            Case 51
+                Err.Clear()
+        End Select
+
+        Resume Next
+    End Function
+
+End Module
