@@ -295,7 +295,7 @@ Friend Class Calc1Form
         ComponentC = SpecForm.ComponentCText.Text
         ComponentH = SpecForm.ComponentHText.Text
 
-        Dim ClassObject As Object = New hexlib.TemperatureCross.Class1
+        Dim ClassObject As Object = New hexlib.TemperatureCross.TemperatureCrossPlotter
         ClassObject.PlotTemperatureCross(CoCurrent, CounterCurrent, TC1, TC2, TH1, TH2, ComponentC, ComponentH, TemperatureUnit)
 
     End Sub

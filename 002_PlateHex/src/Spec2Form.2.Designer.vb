@@ -4,6 +4,8 @@ Partial Friend Class Spec2Form
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        ' Set before the handle exists: under Mono, setting MdiParent in Load recreates the handle and the old window later crashes the program.
+        Me.MdiParent = SoftwareMainForm
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -1,6 +1,13 @@
 Partial Class SummaryForm
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		InitializeComponent()
+		' Set before the handle exists: under Mono, setting MdiParent in Load recreates the handle and the old window later crashes the program.
+		Me.MdiParent = SoftwareMainForm
+	End Sub
+
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SummaryForm))

@@ -5,6 +5,8 @@ Partial Class plts
 		MyBase.New()
 		'This call is required by the Windows Form Designer.
 		InitializeComponent()
+		' Set before the handle exists: under Mono, setting MdiParent in Load recreates the handle and the old window later crashes the program.
+		Me.MdiParent = SoftwareMainForm
 	End Sub
 	'Form overrides dispose to clean up the component list.
 	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)

@@ -1,0 +1,2 @@
+Friend Class AddCorrelationForm
+End Class

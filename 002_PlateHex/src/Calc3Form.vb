@@ -1,0 +1,2 @@
+Friend Class Calc3Form
+End Class

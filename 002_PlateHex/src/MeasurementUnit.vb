@@ -1,0 +1,2 @@
+Friend Class MeasurementUnit
+End Class

@@ -1,0 +1,2 @@
+Friend Class UnitConverter
+End Class

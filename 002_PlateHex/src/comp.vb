@@ -1,0 +1,2 @@
+Friend Class comp
+End Class

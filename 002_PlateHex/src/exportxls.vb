@@ -1,0 +1,2 @@
+Friend Class exportxls
+End Class

@@ -1,0 +1,2 @@
+Friend Class frmAbout
+End Class

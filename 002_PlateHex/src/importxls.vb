@@ -1,0 +1,2 @@
+Friend Class importxls
+End Class

@@ -1,0 +1,2 @@
+Friend Class printablesummary
+End Class
