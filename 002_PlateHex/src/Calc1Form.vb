@@ -221,7 +221,7 @@ Friend Class Calc1Form
             For i2 As Integer = Application.OpenForms.Count - 1 To 1 Step -1
                 Dim f As Form = Application.OpenForms(i2)
                 If Application.OpenForms(i2).Name <> "FormMain" And Application.OpenForms(i2).Name <> "SoftwareMainForm" Then
-                    f.Close()
+                    CloseWhenIdle(f)
                 End If
             Next i2
 
@@ -248,7 +248,7 @@ Friend Class Calc1Form
             For i2 As Integer = Application.OpenForms.Count - 1 To 1 Step -1
                 Dim f As Form = Application.OpenForms(i2)
                 If Application.OpenForms(i2).Name <> "FormMain" And Application.OpenForms(i2).Name <> "SoftwareMainForm" Then
-                    f.Close()
+                    CloseWhenIdle(f)
                 End If
             Next i2
 

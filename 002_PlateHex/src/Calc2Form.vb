@@ -133,7 +133,7 @@ Friend Class Calc2Form
             For i = Application.OpenForms.Count - 1 To 1 Step -1
                 AppForm = Application.OpenForms.Item(i)
                 If Not Application.OpenForms.Item(i).Name = "FormMain" And Not Application.OpenForms.Item(i).Name = "SoftwareMainForm" Then
-                    AppForm.Close()
+                    CloseWhenIdle(AppForm)
 
                 End If
 
@@ -163,7 +163,7 @@ Friend Class Calc2Form
             For i = Application.OpenForms.Count - 1 To 1 Step -1
                 AppForm = Application.OpenForms.Item(i)
                 If Not Application.OpenForms.Item(i).Name = "FormMain" And Not Application.OpenForms.Item(i).Name = "SoftwareMainForm" Then
-                    AppForm.Close()
+                    CloseWhenIdle(AppForm)
 
                 End If
 

@@ -539,7 +539,7 @@ Partial Class Calc3Form
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "Calc3Form"
-        Me.Text = "Calculations - Step 7"
+        Me.Text = "Gasketed Plate Heat Exchanger Design"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Frame1.ResumeLayout(False)
         Me.Frame1.PerformLayout()

@@ -116,7 +116,7 @@ Module GlobalModule
                     ' is closed.
                     Dim globline As Boolean = Application.OpenForms(i).Name <> "FormMain" And Application.OpenForms.Item(i).Name <> "SoftwareMainForm"
                     If globline Then
-                        form.Close()
+                        CloseWhenIdle(form)
                     End If
                 Next
 
@@ -145,6 +145,13 @@ Module GlobalModule
         End Try
         Return Nothing
     End Function
+    ''' <summary>
+    ''' Closes a form as soon as the event in hand is over. Under Mono, a form closed from inside its
+    ''' own Load (as the demo rule's close-all loops do) crashes the program once its Load returns.
+    ''' </summary>
+    Public Sub CloseWhenIdle(ByVal fm As Form)
+        fm.BeginInvoke(New MethodInvoker(Sub() If Not fm.IsDisposed Then fm.Close()))
+    End Sub
     Public Function CheckForErrors() As Boolean
         ' With Resume Next, a line that throws is skipped and the check goes on. If the mass flow
         ' text cannot convert to Double, MFH or MFC stays 0 and is reported as missing below.
@@ -179,21 +186,21 @@ Module GlobalModule
         Dim MFH As Double = SpecForm.MassFlowHText.Text
         Dim MFC As Double = SpecForm.MassFlowCText.Text
 
-        ' These checks flag a field whose text is "0".
-        If CPH = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Specific heat capacity is missing - Please Correct") : ErrorsPresent = True
-        If CPC = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Specific heat capacity is missing - Please Correct") : ErrorsPresent = True
-        If KH = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Thermal Conductivity is missing - Please Correct") : ErrorsPresent = True
-        If KC = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Thermal Conductivity is missing - Please Correct") : ErrorsPresent = True
-        If ViscH = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Viscosity is missing - Please Correct") : ErrorsPresent = True
-        If ViscC = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Viscosity is missing - Please Correct") : ErrorsPresent = True
-        If DenH = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Density is missing - Please Correct") : ErrorsPresent = True
-        If DenC = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Density is missing - Please Correct") : ErrorsPresent = True
-        If PrH = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Prandtl Number is missing or has not been calculated - Please Correct") : ErrorsPresent = True
-        If PrC = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Prandtl Number is missing or has not been calculated - Please Correct") : ErrorsPresent = True
-        If FoulH = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Fouling Factor is missing - Please Correct") : ErrorsPresent = True
-        If FoulC = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Fouling Factor is missing - Please Correct") : ErrorsPresent = True
-        If PHMax = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Maximum Pressure drop has not been specified") : ErrorsPresent = True
-        If PCMax = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Maximum Pressure drop has not been specified") : ErrorsPresent = True
+        ' These checks flag a field whose text is "0" or empty.
+        If CPH = "0" Or CPH = Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Specific heat capacity is missing - Please Correct") : ErrorsPresent = True
+        If CPC = "0" Or CPC = Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Specific heat capacity is missing - Please Correct") : ErrorsPresent = True
+        If KH = "0" Or KH = Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Thermal Conductivity is missing - Please Correct") : ErrorsPresent = True
+        If KC = "0" Or KC = Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Thermal Conductivity is missing - Please Correct") : ErrorsPresent = True
+        If ViscH = "0" Or ViscH = Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Viscosity is missing - Please Correct") : ErrorsPresent = True
+        If ViscC = "0" Or ViscC = Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Viscosity is missing - Please Correct") : ErrorsPresent = True
+        If DenH = "0" Or DenH = Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Density is missing - Please Correct") : ErrorsPresent = True
+        If DenC = "0" Or DenC = Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Density is missing - Please Correct") : ErrorsPresent = True
+        If PrH = "0" Or PrH = Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Prandtl Number is missing or has not been calculated - Please Correct") : ErrorsPresent = True
+        If PrC = "0" Or PrC = Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Prandtl Number is missing or has not been calculated - Please Correct") : ErrorsPresent = True
+        If FoulH = "0" Or FoulH = Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Fouling Factor is missing - Please Correct") : ErrorsPresent = True
+        If FoulC = "0" Or FoulC = Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Fouling Factor is missing - Please Correct") : ErrorsPresent = True
+        If PHMax = "0" Or PHMax = Nothing Then WarningsForm.ListBox1.Items.Add("Hot Side Maximum Pressure drop has not been specified") : ErrorsPresent = True
+        If PCMax = "0" Or PCMax = Nothing Then WarningsForm.ListBox1.Items.Add("Cold Side Maximum Pressure drop has not been specified") : ErrorsPresent = True
 
         ' A zero mass flow is accepted when the matching calculate box is checked.
         If MFH = "0" Then If SpecForm.CalcHMassFlowCheck.Checked = False Then WarningsForm.ListBox1.Items.Add("Hot Side Mass Flow rate is missing - Please specify or Check calculate check box") : ErrorsPresent = True
@@ -225,24 +232,24 @@ Module GlobalModule
 
         ' Only one of area and plate count is needed, so this is flagged only when both are "0".
         If Aeff = "0" And N = "0" Then WarningsForm.ListBox1.Items.Add("Both Total Effective Area and Number of plates are undefined - one of both variable need to be specified - Data input 1") : ErrorsPresent = True
-        If Lv = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Vertical Port Length Lv - Data input 1") : ErrorsPresent = True
-        If Lh = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Horizontal Port Width Lh - Data input 1") : ErrorsPresent = True
-        If ThP = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Plate Thickness - Data input 1") : ErrorsPresent = True
+        If Lv = "0" Or Lv = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Vertical Port Length Lv - Data input 1") : ErrorsPresent = True
+        If Lh = "0" Or Lh = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Horizontal Port Width Lh - Data input 1") : ErrorsPresent = True
+        If ThP = "0" Or ThP = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Plate Thickness - Data input 1") : ErrorsPresent = True
         ' Channel spacing and compressed pack length are likewise alternatives, so this is flagged
         ' only when both are "0".
         If ChSpacing = "0" And CompPackLength = "0" Then WarningsForm.ListBox1.Items.Add("Both Channel Spacing and Compressed plate pack length are undefined - one of both variable need to be specified - Data input 1") : ErrorsPresent = True
-        If Kp = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Plate material thermal conductivity - Data input 1") : ErrorsPresent = True
-        If NoPass = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Number of passes - Data input 1") : ErrorsPresent = True
+        If Kp = "0" Or Kp = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Plate material thermal conductivity - Data input 1") : ErrorsPresent = True
+        If NoPass = "0" Or NoPass = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Number of passes - Data input 1") : ErrorsPresent = True
         If Thappa = "" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please select a Chevron angle - Data input 1") : ErrorsPresent = True
-        If ttinlet = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Enlargement factor - Data input 1") : ErrorsPresent = True
+        If ttinlet = "0" Or ttinlet = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Enlargement factor - Data input 1") : ErrorsPresent = True
 
         If Platetype = "" Then WarningsForm.ListBox1.Items.Add("Please select the Plate material - Data input 2") : ErrorsPresent = True
         If Gaskettype = "" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please select the Gasket Material - Data input 2") : ErrorsPresent = True
         If ConnectionType = "" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please select the Connections Type - Data input 2") : ErrorsPresent = True
         If Frame = "" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please select a Frame - Data input 2") : ErrorsPresent = True
 
-        If Ude = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Assumed overall heat transfer coefficient - Data input 3") : ErrorsPresent = True
-        If Uce = "0" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Assumed overall heat transfer coefficient - Data input 3") : ErrorsPresent = True
+        If Ude = "0" Or Ude = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Assumed overall heat transfer coefficient - Data input 3") : ErrorsPresent = True
+        If Uce = "0" Or Uce = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Assumed overall heat transfer coefficient - Data input 3") : ErrorsPresent = True
 
         ' This does not report an error. It fills an empty correlation choice with "1. Kumar"
         ' directly on the form.
@@ -253,7 +260,7 @@ Module GlobalModule
 
         If Spec2Form.Corr2RadioButton.Checked = True Then
             If Spec2Form.UserCorrHComboBox.Text = "" Then WarningsForm.ListBox1.Items.Add("Please select Hot Side user correlation - Data input 4 (User Correlations)") : ErrorsPresent = True
-            If Spec2Form.ColdCorrComboBox.Text = "" Then WarningsForm.ListBox1.Items.Add("Please select Cold Side user correlation - Data input 4 (User Correlations)") : ErrorsPresent = True
+            If Spec2Form.UserCorrCComboBox.Text = "" Then WarningsForm.ListBox1.Items.Add("Please select Cold Side user correlation - Data input 4 (User Correlations)") : ErrorsPresent = True
         End If
 
         If Spec2Form.Corr3RadioButton.Checked = True Then

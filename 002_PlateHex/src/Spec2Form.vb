@@ -27,11 +27,12 @@ Partial Class Spec2Form
         ' fields.
         AreaCheck.Checked = False
         PlatesCheck.Checked = False
-        PlateMaterialCombo.Text = ""
-        GasketMaterialCombo.Text = ""
-        ConnectionTypeCombo.Text = ""
-        FrameCombo.Text = ""
-        AngleCombo.Text = ""
+        ' Nothing, not "": under Mono, "" leaves a drop-down list's selection in place.
+        PlateMaterialCombo.Text = Nothing
+        GasketMaterialCombo.Text = Nothing
+        ConnectionTypeCombo.Text = Nothing
+        FrameCombo.Text = Nothing
+        AngleCombo.Text = Nothing
         Me.Refresh()
     End Sub
 

@@ -1,7 +1,25 @@
 Partial Friend Class SpecForm
 
+    'Clear Button
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        ' Any assignment that fails is skipped, and the remaining fields are still reset.
         On Error Resume Next
+        ' Unticking these boxes runs their handlers, which unlock the fields they hold; the
+        ' Prandtl boxes are unticked first because their handlers write the Prandtl fields.
+        CalcHPrCheck.Checked = False
+        CalcCPrCheck.Checked = False
+        IgnoreHviscCheck.Checked = False
+        IgnoreCviscCheck.Checked = False
+        CalcHMassFlowCheck.Checked = False
+        CalcCMassFlowCheck.Checked = False
+        ComponentHText.Text = ""
+        ComponentCText.Text = ""
+        ' Numeric fields go back to "0" rather than blank, so they still hold a number.
+        For Each FluidField As TextBox In {TH1Text, TH2Text, MassFlowHText, CpHText, KHText, ViscHText, DenHText, PrHText, FoulHText, PHMaxText, Text15,
+                                           TC1Text, TC2Text, MassFlowCText, CpCText, KCText, ViscCText, DenCText, PrCText, FoulCText, PCMaxText, Text17}
+            FluidField.Text = "0"
+        Next
+        Me.Refresh()
     End Sub
 
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
@@ -128,7 +146,7 @@ Partial Friend Class SpecForm
                 ' and SoftwareMainForm are left open by name.
                 For f = Application.OpenForms.Count - 1 To 1 Step -1
                     Dim frm As Form = Application.OpenForms(f)
-                    If Application.OpenForms(f).Name <> "FormMain" And Application.OpenForms(f).Name <> "SoftwareMainForm" Then frm.Close()
+                    If Application.OpenForms(f).Name <> "FormMain" And Application.OpenForms(f).Name <> "SoftwareMainForm" Then CloseWhenIdle(frm)
                 Next f
 
                 If Not FormMain.Visible Then
@@ -156,7 +174,7 @@ Partial Friend Class SpecForm
                 Dim f As Integer
                 For f = Application.OpenForms.Count - 1 To 1 Step -1
                     Dim frm As Form = Application.OpenForms(f)
-                    If Application.OpenForms(f).Name <> "FormMain" And Application.OpenForms(f).Name <> "SoftwareMainForm" Then frm.Close()
+                    If Application.OpenForms(f).Name <> "FormMain" And Application.OpenForms(f).Name <> "SoftwareMainForm" Then CloseWhenIdle(frm)
                 Next f
 
 
