@@ -73,7 +73,7 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Class Worksheet
         Public Property Name As String
-        Friend ReadOnly Cells As New SortedDictionary(Of String, Object)
+        Friend ReadOnly Cells As New Dictionary(Of String, Object)
 
         Public Function Range(ByVal Cell1 As String) As Range
             Return New Range(Me, Cell1.ToUpperInvariant())

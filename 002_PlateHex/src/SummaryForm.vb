@@ -198,7 +198,8 @@ Partial Friend Class SummaryForm
         End If
 
         ' Save the screen capture (in the clipboard) to an Image object 
-        Return Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
+        ' Under Mono the clipboard can be empty here, and GetDataObject then gives Nothing.
+        Return Clipboard.GetDataObject()?.GetData(DataFormats.Bitmap)
 
     End Function
 

@@ -39,4 +39,14 @@ Public Module Program
                    Next
                End Sub)
     End Sub
+
+    ''' <summary>On through the three calculation screens to SummaryForm.</summary>
+    Public Sub RunToSummary()
+        RunToCalculations()
+        Ui.Run(Sub()
+                   Ui.Click(Forms.Calc1Form.NextButton)
+                   Ui.Click(Forms.Calc2Form.NextButton)
+                   Ui.Click(Forms.Calc3Form.NextButton)
+               End Sub)
+    End Sub
 End Module
