@@ -20,17 +20,10 @@ Public Class MultiCaseDisplayForm
         On Error Resume Next
         If CasesComboBox.SelectedIndex >= 0 AndAlso MsgBox("Do you want to delete " & CasesComboBox.SelectedText & " from your case list?", vbOKCancel + vbQuestion + vbAbortRetryIgnore, "Cases List") = vbYes Then
             Dim cnameStr As String = CType(CasesComboBox.SelectedItem, String)
-            Dim tmpStr As String = Nothing
-
-            Dim filepath As String
             Dim SimsPath As String = Application.StartupPath + "\Sims\"
 
-            ' Only subfolders of the case folder are deleted; the folder itself and files directly
-            ' in it remain.
-            For Each filepath In IO.Directory.GetDirectories(SimsPath & cnameStr)
-                tmpStr = CType(filepath, String)
-                IO.Directory.Delete(tmpStr, True)
-            Next
+            ' The case folder is deleted with everything in it.
+            IO.Directory.Delete(SimsPath & cnameStr, True)
 
             DataGridView1.SelectionMode = DataGridViewSelectionMode.FullColumnSelect
             Dim caseInt As Integer = CasesComboBox.SelectedIndex
@@ -57,6 +50,8 @@ Public Class MultiCaseDisplayForm
         Dim rndnumber As New Random(DateTime.Now.Millisecond)
 
         Dim caseDesktopFolderStr As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        ' Under Mono the desktop folder Environment names need not exist yet.
+        gen.CreateNewFolder(caseDesktopFolderStr)
 
         ' Next(1, 999) yields 1 to 998, e.g. a name ending " - 417".
         Dim filenameStr As String = "PHex Summary of multi case results - " & rndnumber.Next(1, 999)

@@ -124,10 +124,12 @@ Public Class SimsForm
 
             If MultiCaseDisplayForm.Visible = True Then
                 MultiCaseDisplayForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullColumnSelect
-                Dim ix As Integer = CasesListBox.SelectedIndex + 1
-                ' The grid keeps each case in column list index + 1, since its first column holds
-                ' no case. Both lists must stay in the same order for this to pick the right
-                ' column.
+                ' The case's column is the one headed with its name; the list follows the order
+                ' of the Sims folders, which need not be the order the cases were added in.
+                Dim ix As Integer
+                For Each CaseColumn As DataGridViewColumn In MultiCaseDisplayForm.DataGridView1.Columns
+                    If CaseColumn.HeaderText = CSelection Then ix = CaseColumn.Index
+                Next
                 MultiCaseDisplayForm.DataGridView1.Columns.RemoveAt(ix)
                 MultiCaseDisplayForm.CasesComboBox.Items.Remove(CSelection)
                 MultiCaseDisplayForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect

@@ -1,7 +1,6 @@
 Friend Class SoftwareMainForm
 
     Private Sub SoftwareMainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
         FormMain.Show()
     End Sub
 

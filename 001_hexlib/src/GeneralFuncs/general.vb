@@ -167,24 +167,24 @@ Public Class general
         Dim functionReturnValue As Object = Nothing
         Dim s As String = ""
         ' Needs at least one visible column; with none, col is Nothing and the next line throws.
-        Dim col As DataGridViewColumn = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+        Dim col As DataGridViewColumn = NextVisibleColumn(dgv, Nothing)
         Do
             s &= col.HeaderText & Chr(9)
-            col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
+            col = NextVisibleColumn(dgv, col)
         Loop While col IsNot Nothing
         ' Drops the tab after the last header.
         s = s.Substring(0, s.Length - 1)
         s &= Environment.NewLine
 
         For Each row As DataGridViewRow In dgv.Rows
-            col = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+            col = NextVisibleColumn(dgv, Nothing)
 
             Do
                 If (row.Cells(col.Index).Value IsNot Nothing) Then
                     s &= row.Cells(col.Index).Value.ToString
                 End If
                 s &= Chr(9)
-                col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
+                col = NextVisibleColumn(dgv, col)
                 If col Is Nothing Then
                     Exit Do
                 End If
@@ -200,6 +200,14 @@ Public Class general
         MsgBox("Copied to Clipboard!", vbInformation, "Copy")
 
         Return functionReturnValue
+    End Function
+
+    ''' <summary>
+    ''' The visible column after previous in display order, or the first one when previous is
+    ''' Nothing. Under Mono, Columns.GetFirstColumn and GetNextColumn always return Nothing.
+    ''' </summary>
+    Private Function NextVisibleColumn(ByVal dgv As DataGridView, ByVal previous As DataGridViewColumn) As DataGridViewColumn
+        Return dgv.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso (previous Is Nothing OrElse c.DisplayIndex > previous.DisplayIndex)).OrderBy(Function(c) c.DisplayIndex).FirstOrDefault()
     End Function
 
     Public Function FormatMyNumber(No As Object, Optional ByVal n_dec As Integer = 3) As String
