@@ -378,10 +378,10 @@ Partial Class Spec2Form
         On Error Resume Next
         plts.Visible = True
         If SIUnits = True Then
-            plts.Combo1.Text = "SI units"
+            plts.UnitofMeasurementsCombo.Text = "SI units"
         End If
         If USUnits = True Then
-            plts.Combo1.Text = "English (U.S.) units"
+            plts.UnitofMeasurementsCombo.Text = "English (U.S.) units"
         End If
 
         plts.PlateMaterialCombo.Text = PlateMaterialCombo.Text

@@ -147,7 +147,6 @@ Partial Class UnitConverter
         Me.MixedRadioButton.Size = New System.Drawing.Size(70, 20)
         Me.MixedRadioButton.TabIndex = 11
         Me.MixedRadioButton.Text = "Mixed"
-        Me.MixedRadioButton.Checked = True
         '
         'ScientificRadioButton
         '
@@ -164,6 +163,7 @@ Partial Class UnitConverter
         Me.FixedRadioButton.Size = New System.Drawing.Size(60, 20)
         Me.FixedRadioButton.TabIndex = 13
         Me.FixedRadioButton.Text = "Fixed"
+        Me.FixedRadioButton.Checked = True
         '
         'Label6
         '

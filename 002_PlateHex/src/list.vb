@@ -48,9 +48,9 @@ list_Renamed:
 		Dim textout As StreamWriter
 		Dim Index As Integer
 		On Error Resume Next
-        ' The True argument opens the file for appending, so entries go after any existing
-        ' contents instead of replacing them.
-        textout = New StreamWriter(strPrintToFile, True)
+        ' The file is rewritten with the list's entries; the list already holds the ones loaded
+        ' from it.
+        textout = New StreamWriter(strPrintToFile, False)
 		For Index = 0 To lstFormList.Items.Count - 1
 			textout.WriteLine(lstFormList.Items(Index))
 		Next 
@@ -91,7 +91,7 @@ list_Renamed:
 		Dim textout As StreamWriter
 		Dim Index As Integer
 		On Error Resume Next
-        textout = New StreamWriter(strPrintToFile, True)
+        textout = New StreamWriter(strPrintToFile, False)
 		For Index = 0 To lstFormList.Items.Count - 1
 			textout.WriteLine(lstFormList.Items(Index))
 		Next 

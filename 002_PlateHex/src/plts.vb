@@ -258,7 +258,7 @@ Friend Class plts
         Spec2Form.ChSpacingText.Text = List11.Text
         Spec2Form.PlateKText.Text = List12.Text
         Spec2Form.CompPackLenTextBox.Text = List13.Text
-        Spec2Form.AngleCombo.SelectedText = List14.Text
+        Spec2Form.AngleCombo.Text = List14.Text
         MsgBox(Combo1.Text & " Loaded", MsgBoxStyle.Information)
     End Sub
 

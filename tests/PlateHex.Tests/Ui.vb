@@ -58,8 +58,8 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>Clicks a button, check box or radio button as the user does.</summary>
-    Public Sub Click(ByVal target As Control)
+    ''' <summary>Clicks a control or menu item as the user does.</summary>
+    Public Sub Click(ByVal target As Object)
         target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 End Module
