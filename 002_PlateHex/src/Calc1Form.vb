@@ -274,8 +274,8 @@ Friend Class Calc1Form
 
     ''' <summary>
     ''' These locals shadow the shared TC1, TC2, TH1 and TH2, which this handler leaves unchanged.
-    ''' The call is late bound, and On Error Resume Next hides any failure, so no chart appears and
-    ''' no message is shown.
+    ''' The call is late bound; if it fails, On Error Resume Next hides the failure, and then no
+    ''' chart appears and no message is shown.
     ''' </summary>
     Private Sub ChartButton_Click(sender As System.Object, e As System.EventArgs) Handles ChartButton.Click
 

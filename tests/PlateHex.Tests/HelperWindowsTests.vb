@@ -79,24 +79,27 @@ Public Class HelperWindowsTests
 
     <Fact>
     Public Sub SavedSettingsOpenFormMainInThoseUnits()
-        Ui.Run(Sub()
-                   Ui.Click(Forms.SoftwareMainForm.SettingsMenuItem)
-                   Ui.Click(Forms.SettingsForm.USUnitsRadioButton)
-                   Forms.SettingsForm.PathTextBox.Text = "/opt/properties/db.exe"
-                   Ui.Click(Forms.SettingsForm.SaveButton)
-                   Assert.Equal("Settings Saved!", Ui.Messages.Single())
-               End Sub)
-        Program.Start()
-        Ui.Run(Sub()
-                   Assert.True(Forms.FormMain.USUnitsOption.Checked)
-                   Assert.True(USUnits)
-                   Ui.Click(Forms.SoftwareMainForm.DatabaseMenuItem)
-                   Assert.Equal("/opt/properties/db.exe", Forms.dbpath.PathTextBox.Text)
-                   Forms.dbpath.PathTextBox.Text = "/opt/properties/new.exe"
-                   Ui.Click(Forms.dbpath.Button2)
-               End Sub)
-        Assert.Equal("/opt/properties/new.exe", File.ReadAllLines(Path.Combine(Program.Folder, "dblocation.txt"))(0))
-        File.Delete(Path.Combine(Program.Folder, "set.dat"))
+        Try
+            Ui.Run(Sub()
+                       Ui.Click(Forms.SoftwareMainForm.SettingsMenuItem)
+                       Ui.Click(Forms.SettingsForm.USUnitsRadioButton)
+                       Forms.SettingsForm.PathTextBox.Text = "/opt/properties/db.exe"
+                       Ui.Click(Forms.SettingsForm.SaveButton)
+                       Assert.Equal("Settings Saved!", Ui.Messages.Single())
+                   End Sub)
+            Program.Start()
+            Ui.Run(Sub()
+                       Assert.True(Forms.FormMain.USUnitsOption.Checked)
+                       Assert.True(USUnits)
+                       Ui.Click(Forms.SoftwareMainForm.DatabaseMenuItem)
+                       Assert.Equal("/opt/properties/db.exe", Forms.dbpath.PathTextBox.Text)
+                       Forms.dbpath.PathTextBox.Text = "/opt/properties/new.exe"
+                       Ui.Click(Forms.dbpath.Button2)
+                   End Sub)
+            Assert.Equal("/opt/properties/new.exe", File.ReadAllLines(Path.Combine(Program.Folder, "dblocation.txt"))(0))
+        Finally
+            File.Delete(Path.Combine(Program.Folder, "set.dat"))
+        End Try
     End Sub
 
     <Fact>
