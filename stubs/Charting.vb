@@ -30,13 +30,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Left = 8
     End Enum
 
-    Public Enum Docking
-        Top
-        Right
-        Bottom
-        Left
-    End Enum
-
     Public Class Enabler
         Public Property Enabled As Boolean = True
     End Class
@@ -68,7 +61,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class Legend
         Public Property Name As String = ""
         Public Property Enabled As Boolean = True
-        Public Property Docking As Docking = Docking.Right
     End Class
 
     Public Class SmartLabelStyle

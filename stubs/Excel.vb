@@ -54,10 +54,9 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Sheets
         Friend ReadOnly All As New List(Of Worksheet)
 
-        Default Public ReadOnly Property Item(ByVal Index As Object) As Worksheet
+        Default Public ReadOnly Property Item(ByVal Index As String) As Worksheet
             Get
-                If TypeOf Index Is Integer Then Return All(CInt(Index) - 1)
-                Return All.First(Function(sheet) sheet.Name = CStr(Index))
+                Return All.First(Function(sheet) sheet.Name = Index)
             End Get
         End Property
 
