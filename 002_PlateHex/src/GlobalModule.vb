@@ -86,7 +86,7 @@ Module GlobalModule
             FoulingUnit = "hr ft2'F/Btu"
             PressureUnit = "psi"
             AreaUnit = "ft2"
-            LengthUnit = "ft"
+            LengthUnit = "in"
             DiameterUnit = "in"
             UUnit = "Btu/hr ft2'F"
             DutyUnit = "Btu/hr"
@@ -148,9 +148,10 @@ Module GlobalModule
     ''' <summary>
     ''' Closes a form as soon as the event in hand is over. Under Mono, a form closed from inside its
     ''' own Load (as the demo rule's close-all loops do) crashes the program once its Load returns.
+    ''' Dispose, not Close: Mono ignores Close on a form disabled by a modal window that is up.
     ''' </summary>
     Public Sub CloseWhenIdle(ByVal fm As Form)
-        fm.BeginInvoke(New MethodInvoker(Sub() If Not fm.IsDisposed Then fm.Close()))
+        fm.BeginInvoke(New MethodInvoker(Sub() If Not fm.IsDisposed Then fm.Dispose()))
     End Sub
     Public Function CheckForErrors() As Boolean
         ' With Resume Next, a line that throws is skipped and the check goes on. If the mass flow

@@ -18,7 +18,7 @@ Public Class MultiCaseDisplayForm
     ''' </summary>
     Private Sub DeleteCaseButton_Click(sender As Object, e As EventArgs) Handles DeleteCaseButton.Click
         On Error Resume Next
-        If CasesComboBox.SelectedIndex >= 0 AndAlso MsgBox("Do you want to delete " & CasesComboBox.SelectedText & " from your case list?", vbOKCancel + vbQuestion + vbAbortRetryIgnore, "Cases List") = vbYes Then
+        If CasesComboBox.SelectedIndex >= 0 AndAlso MsgBox("Do you want to delete " & CasesComboBox.Text & " from your case list?", vbOKCancel + vbQuestion + vbAbortRetryIgnore, "Cases List") = vbYes Then
             Dim cnameStr As String = CType(CasesComboBox.SelectedItem, String)
             Dim SimsPath As String = Application.StartupPath + "\Sims\"
 

@@ -71,7 +71,7 @@ Public Class SimsForm
     Private Sub CasesListBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CasesListBox.SelectedIndexChanged
         On Error Resume Next
 
-        If CasesListBox.Items.Count > 0 Then
+        If CasesListBox.SelectedIndex >= 0 Then
             CaseNameTextBox.Text = CasesListBox.Text
             Dim Csname As String
             Csname = Application.StartupPath & "\Sims\"

@@ -57,6 +57,8 @@ Partial Class Spec2Form
         SummaryForm.Close()
         UdDatabase.Close()
         xml_importer.Close()
+        datasheet.Close()
+        printablesummary.Close()
 
         ' The averages are computed on every Next click, even when Next only moves to another tab.
         ' If a temperature box holds non-numeric text, CDbl raises an error, Resume Next skips

@@ -49,6 +49,15 @@ Public Class SummaryTests
                    Assert.Contains("cpressurecalc: 51.34 kPa", report)
                    Assert.Contains("noofplates: " & FormatNumber(11, 1), report)
                End Sub)
+        PickExample("Example 2 - US Units")
+        Ui.Run(Sub() Ui.Click(Forms.FormMain.USUnitsOption))
+        RunToSummary()
+        Ui.Run(Sub()
+                   Ui.Click(Forms.SummaryForm.DatasheetButton)
+                   Dim report As String() = CType(Forms.datasheet.ReportViewer1.Controls(0), TextBox).Lines
+                   Assert.Contains("width: 13.78 in", report)
+                   Assert.Contains("portlength: 39.37 in", report)
+               End Sub)
     End Sub
 
     <Fact>

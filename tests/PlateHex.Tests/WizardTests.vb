@@ -38,14 +38,21 @@ Public Class WizardTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub SwitchingUnitsClosesTheLoadedExample()
-        Ui.Answer = DialogResult.Yes
+    <Theory>
+    <InlineData(DialogResult.Yes)>
+    <InlineData(DialogResult.No)>
+    Public Sub SwitchingUnitsClosesTheLoadedExample(ByVal newProject As DialogResult)
+        Ui.Answer = newProject
+        Dim spec As SpecForm = Nothing
         Ui.Run(Sub()
+                   spec = Forms.SpecForm
                    Ui.Click(Forms.FormMain.USUnitsOption)
                    Ui.Click(Forms.FormMain.Command2)
                    Assert.Contains(DemoClose, Ui.Messages)
                    Assert.Equal("", Forms.FormMain.CompanyText.Text)
+               End Sub)
+        Ui.Run(Sub()
+                   Assert.True(spec.IsDisposed)
                End Sub)
     End Sub
 
