@@ -31,6 +31,8 @@ Public Class MultiCaseDisplayForm
             ' Column 0 is the frozen Description column, so combo index 0 maps to grid column 1;
             ' combo order must match the case columns.
             DataGridView1.Columns.RemoveAt(caseInt)
+            ' Mono's DataGridView does not repaint after a column is removed.
+            DataGridView1.Refresh()
             If My.Forms.SimsForm.Visible Then My.Forms.SimsForm.CasesListBox.Items.Remove(cnameStr)
             CasesComboBox.Items.Remove(cnameStr)
             DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect

@@ -131,6 +131,8 @@ Public Class SimsForm
                     If CaseColumn.HeaderText = CSelection Then ix = CaseColumn.Index
                 Next
                 MultiCaseDisplayForm.DataGridView1.Columns.RemoveAt(ix)
+                ' Mono's DataGridView does not repaint after a column is removed.
+                MultiCaseDisplayForm.DataGridView1.Refresh()
                 MultiCaseDisplayForm.CasesComboBox.Items.Remove(CSelection)
                 MultiCaseDisplayForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             End If
