@@ -149,6 +149,19 @@ Friend Class Calc1Form
 		
 		On Error Resume Next
 
+        'Save current variables
+		MassFlowC = SpecForm.MassFlowCText.Text
+        MassFlowH = SpecForm.MassFlowHText.Text
+		TH1 = SpecForm.TH1Text.Text
+		TH2 = SpecForm.TH2Text.Text
+		TC1 = SpecForm.TC1Text.Text
+		TC2 = SpecForm.TC2Text.Text
+		' A flow rate or temperature that is not a number stops here, as the flow step does.
+		If Err.Number <> 0 Then
+			MsgBox("An error has occurred " & Err.Description, MsgBoxStyle.Critical)
+			Exit Sub
+		End If
+
 		Calc2Form.Show()
 		Calc2Form.BringToFront()
 		
@@ -159,14 +172,6 @@ Friend Class Calc1Form
 		NextButton.ForeColor = System.Drawing.Color.Black
 		
 		Me.Visible = False
-
-        'Save current variables
-		MassFlowC = SpecForm.MassFlowCText.Text
-        MassFlowH = SpecForm.MassFlowHText.Text
-		TH1 = SpecForm.TH1Text.Text
-		TH2 = SpecForm.TH2Text.Text
-		TC1 = SpecForm.TC1Text.Text
-		TC2 = SpecForm.TC2Text.Text
 			
 	End Sub
 

@@ -87,8 +87,9 @@ Friend Class FormSave
 
     Private Sub OlderFileCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles OlderFileCheckBox.CheckedChanged
         On Error Resume Next
-        ' Any change to the check box, even unchecking, sets Specific location.
-        AnyLocationRadioButton.Checked = True
+        ' Ticking the box sets Specific location; unticking it (as the default-folder option does)
+        ' leaves the location choice alone.
+        If OlderFileCheckBox.Checked Then AnyLocationRadioButton.Checked = True
     End Sub
 
     Private Sub DeleteProjectButton_Click(sender As Object, e As EventArgs) Handles DeleteProjectButton.Click

@@ -57,9 +57,8 @@ Public Class SettingsForm
         On Error Resume Next
         OpenFileDialog1.Filter = "Executable EXE File (*.EXE)|*.EXE|All Files (*.*)|*.*"
         OpenFileDialog1.InitialDirectory = Application.StartupPath
-        ' The dialog result isn't checked, so Cancel still copies FileName into the box.
-        OpenFileDialog1.ShowDialog()
-        PathTextBox.Text = OpenFileDialog1.FileName
+        ' Only a file picked with OK replaces the path; Cancel keeps the box as it was.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then PathTextBox.Text = OpenFileDialog1.FileName
 
     End Sub
 
@@ -102,6 +101,8 @@ Public Class SettingsForm
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
+        ' A file that cannot be written (a read-only folder, a locked file) is reported, not thrown.
+        On Error GoTo SaveFailed
         Dim writer As StreamWriter
 
         writer = File.CreateText(Application.StartupPath & "\set.dat")
@@ -133,7 +134,9 @@ Public Class SettingsForm
         writer2.Close()
 
         MsgBox("Settings Saved!", MsgBoxStyle.Information, "Software settings")
-
+        Exit Sub
+SaveFailed:
+        MsgBox("Settings could not be saved: " & Err.Description, MsgBoxStyle.Critical, "Software settings")
     End Sub
 
 End Class

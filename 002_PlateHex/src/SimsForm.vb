@@ -31,16 +31,16 @@ Public Class SimsForm
                 MsgBox("Please Enter case name", MsgBoxStyle.Critical, "Case name required")
                 Exit Sub
             End If
-            AddCaseToGrid(MultiCaseDisplayForm.DataGridView1, CaseNameTextBox.Text)
-            FormatDataGridView(MultiCaseDisplayForm.DataGridView1)
-
             Dim Csname As String
             Csname = Application.StartupPath & "\Sims\"
             ' Each case is a folder under Sims named after the case. All three forms save into
             ' that same folder under the same name, and loading reads them back in the same order.
+            ' The case goes into the grid only once it is saved.
             Save_form_Serialize(FormMain, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
             Save_form_Serialize(SpecForm, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
             Save_form_Serialize(Spec2Form, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
+            AddCaseToGrid(MultiCaseDisplayForm.DataGridView1, CaseNameTextBox.Text)
+            FormatDataGridView(MultiCaseDisplayForm.DataGridView1)
             MultiCaseDisplayForm.CasesComboBox.Items.Add(CaseNameTextBox.Text)
             CasesListBox.Items.Clear()
             Dim textFile As String
@@ -53,7 +53,7 @@ Public Class SimsForm
             Next
             CaseNameTextBox.Clear()
         Catch ex As Exception
-
+            MsgBox(CaseNameTextBox.Text & " could not be saved: " & ex.Message, MsgBoxStyle.Critical, "Cases List")
         End Try
     End Sub
     Private Sub RefreshButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshButton.Click
@@ -95,7 +95,12 @@ Public Class SimsForm
                 TemperatureUnit = "'F"
             End If
             msgLabel.Visible = True
-            msgLabel.Text = CasesListBox.Text & " inputs have been loaded successfully to input screen"
+            ' A case file that is missing or cannot be read is reported instead of a success.
+            If Err.Number = 0 Then
+                msgLabel.Text = CasesListBox.Text & " inputs have been loaded successfully to input screen"
+            Else
+                msgLabel.Text = CasesListBox.Text & " inputs could not be loaded: " & Err.Description
+            End If
         Else
 
         End If
@@ -125,8 +130,9 @@ Public Class SimsForm
             If MultiCaseDisplayForm.Visible = True Then
                 MultiCaseDisplayForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullColumnSelect
                 ' The case's column is the one headed with its name; the list follows the order
-                ' of the Sims folders, which need not be the order the cases were added in.
-                Dim ix As Integer
+                ' of the Sims folders, which need not be the order the cases were added in. A case
+                ' with no column removes none (RemoveAt(-1) fails and is skipped).
+                Dim ix As Integer = -1
                 For Each CaseColumn As DataGridViewColumn In MultiCaseDisplayForm.DataGridView1.Columns
                     If CaseColumn.HeaderText = CSelection Then ix = CaseColumn.Index
                 Next

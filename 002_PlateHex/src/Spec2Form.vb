@@ -101,7 +101,8 @@ Partial Class Spec2Form
             'If q is given
             '-------------
             If EnteringQ = True Then
-                If SpecForm.EnterQTextBox.Text <> Nothing Or SpecForm.EnterQTextBox.Text = 0 Then
+                ' Only a number counts as a given duty; a blank or other text leaves step 1 to run.
+                If SpecForm.EnterQTextBox.Text <> Nothing And IsNumeric(SpecForm.EnterQTextBox.Text) Then
                     Calc1Form.DutyLabel.Text = SpecForm.EnterQTextBox.Text
                     Calc1Form.DutyUnitLabel.Text = DutyUnit
                     Calc1Form.Calc1Button.Visible = False
@@ -151,10 +152,10 @@ Partial Class Spec2Form
         If AreaCheck.Checked Then
             ' AreaCheck and PlatesCheck are never left both checked. Setting the other box's
             ' Checked here raises that box's own handler, so both handlers run on one click.
+            ' Unticking leaves the other box alone, so that a tick handed over stays.
             PlatesCheck.Checked = False
             AreaEffText.Enabled = False
         Else
-            PlatesCheck.Checked = False
             AreaEffText.Enabled = True
         End If
 
@@ -171,7 +172,6 @@ Partial Class Spec2Form
             AreaCheck.Checked = False
             NoPlatesText.Enabled = False
         Else
-            AreaCheck.Checked = False
             NoPlatesText.Enabled = True
         End If
 

@@ -87,7 +87,7 @@ Partial Friend Class SpecForm
             Label42.Text = "W/m'K"
             HFoulingUnitLabel.Text = "m2'C/W"
             CFoulingUnitLabel.Text = "m2'C/W"
-            Spec2Form.PlateMatThermalConductivityUnitLabel.Text = "W/m2'K"
+            Spec2Form.PlateMatThermalConductivityUnitLabel.Text = "W/m'K"
             Spec2Form.Label17.Text = "W/m2'C"
             Spec2Form.Label24.Text = "W/m2'C"
             Calc1Form.Label82.Text = "'C"
@@ -110,7 +110,7 @@ Partial Friend Class SpecForm
             Label42.Text = "W/m'K"
             HFoulingUnitLabel.Text = "m2'K/W"
             CFoulingUnitLabel.Text = "m2'K/W"
-            Spec2Form.PlateMatThermalConductivityUnitLabel.Text = "W/m2'K"
+            Spec2Form.PlateMatThermalConductivityUnitLabel.Text = "W/m'K"
             Spec2Form.Label17.Text = "W/m2'K"
             Spec2Form.Label24.Text = "W/m2'K"
             Calc1Form.Label82.Text = "'K"
@@ -470,7 +470,8 @@ Partial Friend Class SpecForm
 	
     ''' <summary>
     ''' Only one stream's flow rate can be calculated, so checking one clears the other. Setting an
-    ''' already-false box raises no event, so the two handlers do not loop.
+    ''' already-false box raises no event, so the two handlers do not loop; unchecking leaves the
+    ''' other box alone, so that a check handed over stays.
     ''' </summary>
     Private Sub CalcHMassFlowCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcHMassFlowCheck.CheckedChanged
         On Error Resume Next
@@ -483,7 +484,6 @@ Partial Friend Class SpecForm
             ' When unchecked the box is reopened for input but keeps its last value.
             MassFlowHText.BackColor = Color.White
             MassFlowHText.Enabled = True
-            CalcCMassFlowCheck.Checked = False
         End If
     End Sub
 	
@@ -500,7 +500,6 @@ Partial Friend Class SpecForm
         Else
             MassFlowCText.BackColor = Color.White
             MassFlowCText.Enabled = True
-            CalcHMassFlowCheck.Checked = False
         End If
     End Sub
 	

@@ -18,11 +18,18 @@ Friend Class comp
         Next
     End Sub
 
-    Private Sub SaveStores()
-        For i As Integer = 0 To StoreFiles.Length - 1
-            SaveListToFile(My.Application.Info.DirectoryPath & "\" & StoreFiles(i), Stores()(i))
-        Next
-    End Sub
+    ''' <summary>Writes every store; tells the user and gives False when one cannot be written.</summary>
+    Private Function SaveStores(ByVal Name As String) As Boolean
+        Try
+            For i As Integer = 0 To StoreFiles.Length - 1
+                SaveListToFile(My.Application.Info.DirectoryPath & "\" & StoreFiles(i), Stores()(i))
+            Next
+        Catch ex As Exception
+            MsgBox(Name & " could not be saved: " & ex.Message, MsgBoxStyle.Critical)
+            Return False
+        End Try
+        Return True
+    End Function
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         If _txtFields_1.Text = "" Then
@@ -35,8 +42,7 @@ Friend Class comp
         For i As Integer = 0 To Values.Length - 1
             Stores()(i).Items.Add(If(Values(i) = "", "-", Values(i)))
         Next
-        SaveStores()
-        MsgBox(_txtFields_1.Text & " has been saved!", MsgBoxStyle.Information)
+        If SaveStores(_txtFields_1.Text) Then MsgBox(_txtFields_1.Text & " has been saved!", MsgBoxStyle.Information)
         FluidsListBox.SelectedIndex = FluidsListBox.Items.Count - 1
     End Sub
 
@@ -50,8 +56,7 @@ Friend Class comp
         For Each Store As ListBox In Stores()
             Store.Items.RemoveAt(Index)
         Next
-        SaveStores()
-        MsgBox(Name & " has been deleted!", MsgBoxStyle.Information)
+        If SaveStores(Name) Then MsgBox(Name & " has been deleted!", MsgBoxStyle.Information)
     End Sub
 
     Private Sub LoadHotButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadHotButton.Click

@@ -14,10 +14,11 @@ Public Class dbpath
         On Error Resume Next
         OpenFileDialog1.Filter = "exe File (*.exe)|*.exe|All Files (*.*)|*.*"
         OpenFileDialog1.InitialDirectory = Application.StartupPath
-        ' On Cancel the box gets the dialog's current FileName, at first "Property database.exe".
-        OpenFileDialog1.ShowDialog()
-        PathTextBox.Text = OpenFileDialog1.FileName
-        PathTextBox.Text = OpenFileDialog1.FileName
+        ' Only a file picked with OK replaces the path; Cancel keeps the box as it was.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            PathTextBox.Text = OpenFileDialog1.FileName
+            PathTextBox.Text = OpenFileDialog1.FileName
+        End If
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -25,7 +26,8 @@ Public Class dbpath
         Dim writer As New System.IO.StreamWriter(Application.StartupPath & "\dblocation.txt")
         writer.WriteLine(Me.PathTextBox.Text)
         writer.Close()
-        MsgBox("Saved!", vbInformation)
+        ' A write that failed leaves its error in Err, and is reported instead.
+        If Err.Number = 0 Then MsgBox("Saved!", vbInformation) Else MsgBox("Could not be saved: " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     Private Sub CloseButton_Click(sender As System.Object, e As System.EventArgs) Handles CloseButton.Click

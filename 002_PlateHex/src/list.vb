@@ -32,24 +32,23 @@ Module list
 		FileClose(Filnr)
 		
 		Exit Function
-' Error 51 is cleared, and for any error Resume Next continues at the statement after the one that
-' failed, so no error reaches the caller.
+' Error 51 is cleared and the load goes on at the next statement. Any other error (a missing file,
+' say) ends the load: resuming would re-enter the EOF loop for ever. No error reaches the caller.
 list_Renamed: 
         Select Case Err.Number
             Case 51
                 Err.Clear()
+                Resume Next
         End Select
-
-        Resume Next
+        FileClose(Filnr)
 		
 	End Function
 	
 	Function SaveListToFile(ByVal strPrintToFile As String, ByRef lstFormList As System.Windows.Forms.ListBox) As Object
 		Dim textout As StreamWriter
 		Dim Index As Integer
-		On Error Resume Next
         ' The file is rewritten with the list's entries; the list already holds the ones loaded
-        ' from it.
+        ' from it. A file that cannot be written raises its error to the caller.
         textout = New StreamWriter(strPrintToFile, False)
 		For Index = 0 To lstFormList.Items.Count - 1
 			textout.WriteLine(lstFormList.Items(Index))
@@ -81,16 +80,15 @@ list_Renamed:
         Select Case Err.Number
             Case 51
                 Err.Clear()
+                Resume Next
         End Select
-
-        Resume Next
+        FileClose(filenr)
 		
 	End Function
 	
 	Function Savecombo(ByVal strPrintToFile As String, ByRef lstFormList As System.Windows.Forms.ComboBox, Optional ByVal blnClearList As Boolean = False) As Object
 		Dim textout As StreamWriter
 		Dim Index As Integer
-		On Error Resume Next
         textout = New StreamWriter(strPrintToFile, False)
 		For Index = 0 To lstFormList.Items.Count - 1
 			textout.WriteLine(lstFormList.Items(Index))
@@ -111,7 +109,8 @@ list_Renamed:
 
         FNum = FreeFile()
         FileOpen(FNum, SourceFile, OpenMode.Input)
-        pbar.Maximum = (EOF(FNum))
+        ' The bar's scale is the file's length in bytes, which no line count exceeds.
+        pbar.Maximum = (LOF(FNum))
         Do While EOF(FNum) = False
             TextIn = LineInput(FNum)
             If TextIn <> prevString Then
@@ -126,9 +125,9 @@ list:
         Select Case Err.Number
             Case 51
                 Err.Clear()
+                Resume Next
         End Select
-
-        Resume Next
+        FileClose(FNum)
     End Function
     Function LoadListFromFile3(ByRef SourceFile As String, ByRef ToFormList As System.Windows.Forms.ListBox, ByRef pbar As System.Windows.Forms.ProgressBar) As Object
         Dim TextIn As String
@@ -143,7 +142,8 @@ list:
 
         FNum = FreeFile()
         FileOpen(FNum, SourceFile, OpenMode.Input)
-        pbar.Maximum = (EOF(FNum))
+        ' The bar's scale is the file's length in bytes, which no line count exceeds.
+        pbar.Maximum = (LOF(FNum))
         Do While EOF(FNum) = False
             TextIn = LineInput(FNum)
             If TextIn <> prevString Then
@@ -160,9 +160,9 @@ list:
         Select Case Err.Number
             Case 51
                 Err.Clear()
+                Resume Next
         End Select
-
-        Resume Next
+        FileClose(FNum)
     End Function
 
 End Module

@@ -93,7 +93,7 @@ Friend Class plts
             End If
 
             ' All fifteen stores are saved together after each add, so the files keep matching
-            ' record counts.
+            ' record counts when every one can be written.
             Savecombo(My.Application.Info.DirectoryPath & "\usridp.txt", Combo1, False)
             SaveListToFile(My.Application.Info.DirectoryPath & "\usrunitp", List1)
             SaveListToFile(My.Application.Info.DirectoryPath & "\usrpmat", List2)
@@ -112,7 +112,8 @@ Friend Class plts
             SaveListToFile(My.Application.Info.DirectoryPath & "\angle.txt", List14)
 
             Refresh()
-            MsgBox(IDText.Text & " has been saved!", MsgBoxStyle.Information)
+            ' A store that could not be written leaves its error in Err.
+            If Err.Number = 0 Then MsgBox(IDText.Text & " has been saved!", MsgBoxStyle.Information) Else MsgBox(IDText.Text & " could not be saved: " & Err.Description, MsgBoxStyle.Critical)
             ' This runs after saving and raises Combo1's change events. The View tab then lands on
             ' the matching ID if Combo1 finds it among its items.
             Combo1.Text = IDText.Text
@@ -137,8 +138,8 @@ Friend Class plts
     Private Sub cmdDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelete.Click
         On Error Resume Next
         ' An empty combo text also equals Nothing in a Visual Basic string comparison, so a blank
-        ' entry is caught here too.
-        If Combo1.Text = Nothing Then
+        ' entry is caught here too, and so is an ID typed over the pick that matches no record.
+        If Combo1.Text = Nothing Or Combo1.SelectedIndex = -1 Then
             MsgBox("Please select an item from the drop down box", MsgBoxStyle.Critical)
         Else
             ' The ID is captured first because removing the item changes Combo1.Text before the
@@ -181,7 +182,7 @@ Friend Class plts
             SaveListToFile(My.Application.Info.DirectoryPath & "\angle.txt", List14)
 
             Refresh()
-            MsgBox(id & " has been deleted!", MsgBoxStyle.Information)
+            If Err.Number = 0 Then MsgBox(id & " has been deleted!", MsgBoxStyle.Information) Else MsgBox(id & " could not be deleted: " & Err.Description, MsgBoxStyle.Critical)
         End If
     End Sub
 

@@ -78,6 +78,8 @@ Public Class CasesTests
                    Forms.SimsForm.Show()
                    Ui.Click(Forms.SimsForm.RefreshButton)
                    Assert.Equal("Copied case", Forms.SimsForm.CasesListBox.Items.Cast(Of String)().Single())
+                   Forms.SimsForm.CasesListBox.SelectedIndex = 0
+                   Assert.StartsWith("Copied case inputs could not be loaded", Forms.SimsForm.msgLabel.Text)
                End Sub)
     End Sub
 
@@ -92,6 +94,11 @@ Public Class CasesTests
                    Ui.Click(Forms.SimsForm.DeleteSelectedButton)
                    Assert.False(Directory.Exists(Path.Combine(Sims, "Case A")))
                    Assert.Equal({"Case B"}, list.Items.Cast(Of String)())
+                   Assert.Equal({"Description", "Case B"}, Grid().Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+                   Directory.CreateDirectory(Path.Combine(Sims, "Old case"))
+                   Ui.Click(Forms.SimsForm.RefreshButton)
+                   list.SelectedIndex = list.Items.IndexOf("Old case")
+                   Ui.Click(Forms.SimsForm.DeleteSelectedButton)
                    Assert.Equal({"Description", "Case B"}, Grid().Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
                End Sub)
     End Sub

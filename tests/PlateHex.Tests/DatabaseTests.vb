@@ -92,6 +92,13 @@ Public Class DatabaseTests
                    Assert.Equal({"P-2"}, Lines("usridp.txt"))
                    Assert.Equal({"P-2 Lv"}, Lines("usrvport"))
                    Assert.Equal({"SI units"}, Lines("usrunitp"))
+                   plates.Combo1.Text = "P-2"
+                   ' Typing an ID over the pick clears the selection, as a key press does.
+                   plates.Combo1.SelectedIndex = -1
+                   plates.Combo1.Text = "P-9"
+                   Ui.Click(plates.cmdDelete)
+                   Assert.Equal("Please select an item from the drop down box", Ui.Messages.Last())
+                   Assert.Equal({"P-2 Lv"}, Lines("usrvport"))
                End Sub)
     End Sub
 
@@ -107,6 +114,22 @@ Public Class DatabaseTests
                    SaveListToFile(store, list)
                    Assert.Equal({"4.09", "43.98", "12.5"}, Lines("usrarea"))
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadingAMissingListFileEnds()
+        Dim missing As String = Path.Combine(Program.Folder, "no such list")
+        Dim list As New ListBox, combo As New ComboBox, bar As New ProgressBar
+        list.Items.Add("old")
+        Dim load As Threading.Tasks.Task = Threading.Tasks.Task.Run(
+            Sub()
+                LoadListFromFile(missing, list)
+                Loadcombo(missing, combo)
+                LoadListFromFile2(missing, list, bar)
+                LoadListFromFile3(missing, list, bar)
+            End Sub)
+        Assert.True(load.Wait(10000))
+        Assert.Empty(list.Items)
     End Sub
 
     <Fact>

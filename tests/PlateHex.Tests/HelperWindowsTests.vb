@@ -84,6 +84,7 @@ Public Class HelperWindowsTests
                        Ui.Click(Forms.SoftwareMainForm.SettingsMenuItem)
                        Ui.Click(Forms.SettingsForm.USUnitsRadioButton)
                        Forms.SettingsForm.PathTextBox.Text = "/opt/properties/db.exe"
+                       Ui.Click(Forms.SettingsForm.Button1)
                        Ui.Click(Forms.SettingsForm.SaveButton)
                        Assert.Equal("Settings Saved!", Ui.Messages.Single())
                    End Sub)
@@ -94,6 +95,7 @@ Public Class HelperWindowsTests
                        Ui.Click(Forms.SoftwareMainForm.DatabaseMenuItem)
                        Assert.Equal("/opt/properties/db.exe", Forms.dbpath.PathTextBox.Text)
                        Forms.dbpath.PathTextBox.Text = "/opt/properties/new.exe"
+                       Ui.Click(Forms.dbpath.Button1)
                        Ui.Click(Forms.dbpath.Button2)
                    End Sub)
             Assert.Equal("/opt/properties/new.exe", File.ReadAllLines(Path.Combine(Program.Folder, "dblocation.txt"))(0))
@@ -109,6 +111,10 @@ Public Class HelperWindowsTests
                    Ui.Click(Forms.FormSave.SaveButton)
                    Ui.Click(Forms.FormSave.LoadButton)
                    Assert.Equal({"This feature is not available in Demo mode", "This feature is not available in Demo mode"}, Ui.Messages)
+                   Ui.Click(Forms.FormSave.OlderFileCheckBox)
+                   Ui.Click(Forms.FormSave.DefaultfolderRadioButton)
+                   Assert.True(Forms.FormSave.DefaultfolderRadioButton.Checked)
+                   Assert.False(Forms.FormSave.OlderFileCheckBox.Checked)
                End Sub)
     End Sub
 

@@ -4,7 +4,8 @@ Imports System.Threading
 ''' <summary>
 ''' Runs test code on one STA thread with a message loop, the way the program runs on its own UI
 ''' thread, so My.Forms default instances live on between calls. Message boxes that the code opens
-''' are answered with <see cref="Answer"/> and their text is kept in <see cref="Messages"/>.
+''' are answered with <see cref="Answer"/> and their text is kept in <see cref="Messages"/>; file
+''' dialogs are cancelled.
 ''' </summary>
 Public Module Ui
     Public Property Answer As DialogResult = DialogResult.OK
@@ -34,6 +35,8 @@ Public Module Ui
             If open.GetType().Name = "MessageBoxForm" AndAlso open.Visible Then
                 Messages.Add(CStr(open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(open)))
                 open.DialogResult = Answer
+            ElseIf open.GetType().Name = "DialogForm" AndAlso open.Visible Then
+                open.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub

@@ -107,21 +107,33 @@ Public Class WizardTests
                    Assert.False(spec.MassFlowHText.Enabled)
                    spec.CalcCMassFlowCheck.Checked = True
                    Assert.False(spec.CalcHMassFlowCheck.Checked)
+                   Assert.True(spec.CalcCMassFlowCheck.Checked)
                    Assert.True(spec.MassFlowHText.Enabled)
                    Assert.Equal("0", spec.MassFlowCText.Text)
+                   spec.CalcHMassFlowCheck.Checked = True
+                   Assert.True(spec.CalcHMassFlowCheck.Checked)
+                   Assert.False(spec.CalcCMassFlowCheck.Checked)
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub SpecifiedHeatLoadIsShownOnCalc1Form()
+    ''' <summary>From FormMain's Start, the heat load Q given as q, with the cold flow to be
+    ''' calculated (else Next switches Q back to calculated).</summary>
+    Private Shared Sub SpecifyHeatLoad(ByVal q As String)
         Ui.Run(Sub()
                    Ui.Click(Forms.FormMain.Command2)
                    Forms.SpecForm.CalcCMassFlowCheck.Checked = True
                    Forms.SpecForm.CalculateQRadioButton.Checked = False
                    Forms.SpecForm.EnterQRadioButton.Checked = True
+                   Forms.SpecForm.EnterQTextBox.Text = q
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SpecifiedHeatLoadIsShownOnCalc1Form()
+        SpecifyHeatLoad("450")
+        Ui.Run(Sub()
                    Assert.True(Forms.SpecForm.EnterQTextBox.Visible)
                    Assert.Equal("kW", Forms.SpecForm.DutyUnitLabel.Text)
-                   Forms.SpecForm.EnterQTextBox.Text = "450"
                End Sub)
         RunToCalculations()
         Ui.Run(Sub()
@@ -129,6 +141,16 @@ Public Class WizardTests
                    Forms.SpecForm.CalculateQRadioButton.Checked = True
                    Assert.False(Forms.SpecForm.EnterQTextBox.Visible)
                    Assert.False(EnteringQ)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BlankHeatLoadLeavesTheFirstStepToRun()
+        SpecifyHeatLoad("")
+        RunToCalculations()
+        Ui.Run(Sub()
+                   Assert.True(Forms.Calc1Form.Calc1Button.Visible)
+                   Assert.Equal(Color.Blue, Forms.Calc1Form.Calc1Button.BackColor)
                End Sub)
     End Sub
 
@@ -208,11 +230,14 @@ Public Class WizardTests
                    Dim plate As Spec2Form = Forms.Spec2Form
                    plate.AreaCheck.Checked = True
                    Assert.False(plate.AreaEffText.Enabled)
-                   plate.AreaCheck.Checked = False
                    plate.PlatesCheck.Checked = True
+                   Assert.True(plate.PlatesCheck.Checked)
                    Assert.False(plate.AreaCheck.Checked)
                    Assert.True(plate.AreaEffText.Enabled)
                    Assert.False(plate.NoPlatesText.Enabled)
+                   plate.AreaCheck.Checked = True
+                   Assert.True(plate.AreaCheck.Checked)
+                   Assert.False(plate.PlatesCheck.Checked)
                End Sub)
     End Sub
 
@@ -327,6 +352,18 @@ Public Class WizardTests
                    Ui.Click(third.Calc7Button)
                    Ui.Click(third.NextButton)
                    Assert.True(Forms.SummaryForm.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NextStopsOnAFlowRateThatIsNotANumber()
+        RunToCalculations()
+        Ui.Run(Sub()
+                   Forms.SpecForm.MassFlowHText.Text = "ten"
+                   Ui.Click(Forms.Calc1Form.NextButton)
+                   Assert.StartsWith("An error has occurred", Ui.Messages.Single())
+                   Assert.True(Forms.Calc1Form.Visible)
+                   Assert.False(Forms.Calc2Form.Visible)
                End Sub)
     End Sub
 
