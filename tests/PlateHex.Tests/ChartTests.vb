@@ -26,6 +26,18 @@ Public Class ChartTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AHotSideANamesTheSeriesThatCarriesIt()
+        Ui.Run(Sub()
+                   Call New TemperatureCrossPlotter().PlotTemperatureCross(False, True, 90, 50, 20, 45, "Oil", "Water", "'C")
+                   Dim chart = LastChart().Chart1
+                   Assert.Equal("Oil (Hot Side Profile)", chart.Series(1).Name)
+                   Assert.Equal({50.0, 90.0}, chart.Series(1).Points.Select(Function(p) p.YValues(0)))
+                   Assert.Equal(Color.Red, chart.Series(1).Color)
+                   Assert.Equal("Water (Cold Side Profile)", chart.Series(0).Name)
+               End Sub)
+    End Sub
+
     <Theory>
     <InlineData(90, 50, 20, 45, "A", "B")>
     <InlineData(20, 45, 90, 50, "B", "A")>

@@ -53,11 +53,14 @@ Public Class general
     End Function
 
 
+    ' One generator for all calls: a new one per call is seeded from the clock, and calls in quick
+    ' succession would all pick the same colour.
+    Private Shared ReadOnly r As New Random
+
     Public Function randomcolor() As Color
         Dim fun_result As Color
 
 
-        Dim r As New Random
         Dim colors As New List(Of Color)
         colors.Add(Color.AliceBlue)
         colors.Add(Color.AntiqueWhite)
@@ -103,14 +106,18 @@ Public Class general
 
         'Write out all the records row by row
 
-        For row = 0 To DataGridView.Rows.Count - 1
-            strLine = ""
-            For col = 0 To colMax
-                strLine = strLine & Replace(DataGridView.Rows(row).Cells(col).Value, strDelimiter, "") & IIf(col < colMax, strDelimiter, "")
-            Next col
-            writer.WriteLine(strLine)
-        Next
-        writer.Close()
+        ' The file is closed even when a cell's value cannot be written as text.
+        Try
+            For row = 0 To DataGridView.Rows.Count - 1
+                strLine = ""
+                For col = 0 To colMax
+                    strLine = strLine & Replace(DataGridView.Rows(row).Cells(col).Value, strDelimiter, "") & IIf(col < colMax, strDelimiter, "")
+                Next col
+                writer.WriteLine(strLine)
+            Next
+        Finally
+            writer.Close()
+        End Try
         MsgBox("Exported to: " & strExportFileName, MsgBoxStyle.Information)
         Return functionReturnValue
     End Function
@@ -146,19 +153,23 @@ Public Class general
         Dim linecount As Integer = Nothing
 
 
-        Do While reader.Peek <> -1
-            ' The first line is treated as a header and skipped; every comma splits a field, with
-            ' no quote handling.
-            If linecount > 0 Then
-                s = reader.ReadLine
-                Dim arrWords() As String = Split(s, ",")
-                dg.Rows.Add(arrWords)
-            Else
-                s = reader.ReadLine
-            End If
-            linecount += 1
-        Loop
-        reader.Close()
+        ' The file is closed even when a line does not fit the grid.
+        Try
+            Do While reader.Peek <> -1
+                ' The first line is treated as a header and skipped; every comma splits a field, with
+                ' no quote handling.
+                If linecount > 0 Then
+                    s = reader.ReadLine
+                    Dim arrWords() As String = Split(s, ",")
+                    dg.Rows.Add(arrWords)
+                Else
+                    s = reader.ReadLine
+                End If
+                linecount += 1
+            Loop
+        Finally
+            reader.Close()
+        End Try
 
         Return functionReturnValue
     End Function

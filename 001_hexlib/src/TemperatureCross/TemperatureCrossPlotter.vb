@@ -92,20 +92,27 @@ Public Class TemperatureCrossPlotter
             Dim SeriesR As New Series
             SeriesL.Name = ColdSideName & " (Cold Side Profile)"
             SeriesR.Name = HotSideName & " (Hot Side Profile)"
+            ' SeriesR carries side B's temperatures and SeriesL side A's (see below), so a hot side A
+            ' names them the other way round.
+            If HotSideName = SideA_Name And HotSideName <> SideB_Name Then
+                SeriesL.Name = HotSideName & " (Hot Side Profile)"
+                SeriesR.Name = ColdSideName & " (Cold Side Profile)"
+            End If
 
 
-            PlotForm.Chart1.ChartAreas(0).AxisY.Maximum = Max(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
-            PlotForm.Chart1.ChartAreas(0).AxisY.Minimum = Min(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
-            PlotForm.Chart1.ChartAreas(0).AxisY2.Maximum = Max(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
-            PlotForm.Chart1.ChartAreas(0).AxisY2.Minimum = Min(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
-            PlotForm.Chart1.ChartAreas(0).AxisX.Minimum = 0
-            PlotForm.Chart1.ChartAreas(0).AxisX.Maximum = 100
             SeriesL.ChartType = SeriesChartType.Line
             SeriesR.ChartType = SeriesChartType.Line
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY = New Axis
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY.IsMarginVisible = False
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY2 = New Axis
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY2.IsMarginVisible = False
+            ' The temperature range goes on the fresh axes above, which would otherwise drop it.
+            PlotForm.Chart1.ChartAreas(0).AxisY.Maximum = Max(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
+            PlotForm.Chart1.ChartAreas(0).AxisY.Minimum = Min(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
+            PlotForm.Chart1.ChartAreas(0).AxisY2.Maximum = Max(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
+            PlotForm.Chart1.ChartAreas(0).AxisY2.Minimum = Min(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
+            PlotForm.Chart1.ChartAreas(0).AxisX.Minimum = 0
+            PlotForm.Chart1.ChartAreas(0).AxisX.Maximum = 100
 
 
             PlotForm.Chart1.ChartAreas(0).AxisX.Title = "Temperature Profile (" & TemperatureUnt & ")"
