@@ -309,10 +309,10 @@ Module GlobalModule
 
             Dim values() As String
             For Each line In System.IO.File.ReadAllLines(file_name)
-                ' StartsWith matches on prefix, so one name can match several lines. The loop does
-                ' not stop at a match, so the last matching line wins. A matching line with fewer
-                ' than five fields throws.
-                If line.StartsWith(Corr_name) Then
+                ' Only a line whose name field is Corr_name matches, not one that merely starts with
+                ' it. The loop does not stop at a match, so of lines with the same name the last
+                ' wins. A matching line with fewer than five fields throws.
+                If line.StartsWith(Corr_name & ",") Then
                     values = line.Split(",")
                     C = values(1).ToString
                     n = values(2).ToString

@@ -98,11 +98,15 @@ Public Class ManufacturerPlates
         Call Get_Plates(DataGridView1, ManufacturerComboBox.Text)
     End Sub
     Private Sub LoadtoPlateButton_Click(sender As Object, e As EventArgs) Handles LoadtoPlateButton.Click
-        ' A label still showing "-" fails the arithmetic, and Resume Next skips only that
-        ' assignment, so the field in Spec2Form keeps its old value while the rest still load.
+        ' A dimension label that is not a number (still "-" while no plate is picked) stops the
+        ' load, so that Spec2Form does not mix the old plate's values with the new one's.
         On Error Resume Next
         If SIUnits = False And USUnits = False Then
             MsgBox("Please Specify Unit of measurements before using this feature", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+
+        ElseIf Not (IsNumeric(LvLabel.Text) And IsNumeric(LhLabel.Text) And IsNumeric(DpLabel.Text) And IsNumeric(PlateThicknessLabel.Text) And IsNumeric(ChannelSpacingLabel.Text)) Then
+            MsgBox("Please select a plate from the list", MsgBoxStyle.Critical, "Error")
             Exit Sub
 
         ElseIf SIUnits = True Then
@@ -174,6 +178,8 @@ Public Class ManufacturerPlates
 
                 Spec2Form.AngleCombo.Text = "Other"
                 Spec2Form.EnterAngleTextBox.Text = Me.ChevronAngleLabel.Text
+                Spec2Form.PlateTypeTextBox.Text = PlateTypeLabel.Text
+                Spec2Form.ManufacturerTextBox.Text = ManufacturerComboBox.Text
             Else
                 MsgBox("Plates Specification Window is closed or not in project mode", MsgBoxStyle.Critical, "Error")
                 Exit Sub
@@ -184,11 +190,11 @@ Public Class ManufacturerPlates
         ' values below overwrite the SI ones just written.
         If USUnits = True Then
             If Spec2Form.Visible = True Then ' checks if the plate specification is open else warns the user to open it first
-                ' In US units, every length goes to Spec2Form in inches. 0.0394 is a rounded
-                ' 1/25.4, so 100 mm gives 3.94 rather than 3.937.
+                ' In US units, every length goes to Spec2Form in inches: millimetres are divided by
+                ' 25.4, so 100 mm gives 3.937.
                 If LengthUnitComboBox.Text = "mm" Then
-                    Spec2Form.LvText.Text = FormatNumber(LvLabel.Text * 0.0394, 4)                             'Loads Lv
-                    Spec2Form.LhText.Text = FormatNumber(LhLabel.Text * 0.0394, 4)                             'Loads Lh
+                    Spec2Form.LvText.Text = FormatNumber(LvLabel.Text / 25.4, 4)                             'Loads Lv
+                    Spec2Form.LhText.Text = FormatNumber(LhLabel.Text / 25.4, 4)                             'Loads Lh
                 ElseIf LengthUnitComboBox.Text = "m" Then
                     Spec2Form.LvText.Text = FormatNumber(LvLabel.Text * (39.3701), 4)                             'Loads Lv
                     Spec2Form.LhText.Text = FormatNumber(LhLabel.Text * (39.3701), 4)                             'Loads Lh
@@ -203,7 +209,7 @@ Public Class ManufacturerPlates
                 If DpUnitComboBox.Text = "m" Then
                     Spec2Form.DpText.Text = FormatNumber(DpLabel.Text * (39.3701), 4)
                 ElseIf DpUnitComboBox.Text = "mm" Then
-                    Spec2Form.DpText.Text = FormatNumber(DpLabel.Text * 0.0394, 4)
+                    Spec2Form.DpText.Text = FormatNumber(DpLabel.Text / 25.4, 4)
                 ElseIf DpUnitComboBox.Text = "ft" Then
                     Spec2Form.DpText.Text = FormatNumber(DpLabel.Text * 12, 4)
                 ElseIf DpUnitComboBox.Text = "inch" Then
@@ -217,7 +223,7 @@ Public Class ManufacturerPlates
                 ElseIf PlateThicknessUnitComboBox.Text = "inch" Then
                     Spec2Form.PlateThicknessText.Text = PlateThicknessLabel.Text
                 ElseIf PlateThicknessUnitComboBox.Text = "mm" Then
-                    Spec2Form.PlateThicknessText.Text = FormatNumber(PlateThicknessLabel.Text * 0.0394, 4)
+                    Spec2Form.PlateThicknessText.Text = FormatNumber(PlateThicknessLabel.Text / 25.4, 4)
                 End If
 
                 If ChannelSpUnitComboBox.Text = "m" Then
@@ -227,7 +233,7 @@ Public Class ManufacturerPlates
                 ElseIf ChannelSpUnitComboBox.Text = "inch" Then
                     Spec2Form.ChSpacingText.Text = ChannelSpacingLabel.Text
                 ElseIf ChannelSpUnitComboBox.Text = "mm" Then
-                    Spec2Form.ChSpacingText.Text = FormatNumber(ChannelSpacingLabel.Text * 0.0394, 4)
+                    Spec2Form.ChSpacingText.Text = FormatNumber(ChannelSpacingLabel.Text / 25.4, 4)
                 End If
 
 

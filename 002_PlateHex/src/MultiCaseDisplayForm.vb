@@ -59,5 +59,7 @@ Public Class MultiCaseDisplayForm
         Dim filenameStr As String = "PHex Summary of multi case results - " & rndnumber.Next(1, 999)
 
         gen.subExportDGVToCSV(caseDesktopFolderStr & "\" & filenameStr & ".csv", DataGridView1, True, ",")
+        ' A failed export is reported, not skipped.
+        If Err.Number <> 0 Then MsgBox("An error has occurred " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 End Class

@@ -105,6 +105,12 @@ Public Class SettingsForm
         On Error GoTo SaveFailed
         Dim writer As StreamWriter
 
+        ' With no unit chosen nothing is saved, and set.dat keeps what it holds.
+        If SIUnitsRadioButton.Checked = False And USUnitsRadioButton.Checked = False Then
+            MsgBox("Please select unit to set as default", MsgBoxStyle.Information, "Select Unit")
+            Exit Sub
+        End If
+
         writer = File.CreateText(Application.StartupPath & "\set.dat")
         With writer
             If SIUnitsRadioButton.Checked Then
@@ -113,11 +119,6 @@ Public Class SettingsForm
 
             If USUnitsRadioButton.Checked Then
                 UnitSetting = "US"
-            End If
-
-            ' This only warns; the file is still written with the previous UnitSetting.
-            If SIUnitsRadioButton.Checked = False And USUnitsRadioButton.Checked = False Then
-                MsgBox("Please select unit to set as default", MsgBoxStyle.Information, "Select Unit")
             End If
 
 

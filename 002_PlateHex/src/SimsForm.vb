@@ -122,9 +122,9 @@ Public Class SimsForm
                 For Each sFile In Directory.GetFiles(UFolder)
                     File.Delete(sFile)
                 Next
-                ' Only files are removed before this non-recursive delete, so a case folder with
-                ' subfolders stays on disk. Errors are swallowed by On Error Resume Next.
-                System.IO.Directory.Delete(UFolder)
+                ' The folder goes with anything left in it, subfolders too. Errors are swallowed by
+                ' On Error Resume Next.
+                System.IO.Directory.Delete(UFolder, True)
             End If
 
             If MultiCaseDisplayForm.Visible = True Then

@@ -284,7 +284,7 @@ Partial Class Spec2Form
             UserCorrCComboBox.Items.Clear()
             If Corr2DataGridView.RowCount > 0 Then
                 RowCount = Corr2DataGridView.Rows.Count
-                For i = 0 To RowCount
+                For i = 0 To RowCount - 1
                     UserCorrCComboBox.Items.Add(Corr2DataGridView.Rows(i).Cells(0).Value)
                     UserCorrHComboBox.Items.Add(Corr2DataGridView.Rows(i).Cells(0).Value)
                 Next
@@ -531,7 +531,7 @@ Partial Class Spec2Form
             UserCorrCComboBox.Items.Clear()
             If Corr2DataGridView.RowCount > 0 Then
                 RowCount = Corr2DataGridView.Rows.Count
-                For i = 0 To RowCount
+                For i = 0 To RowCount - 1
                     UserCorrCComboBox.Items.Add(Corr2DataGridView.Rows(i).Cells(0).Value)
                     UserCorrHComboBox.Items.Add(Corr2DataGridView.Rows(i).Cells(0).Value)
                 Next

@@ -290,9 +290,9 @@ Module UnitsModule
         'Check user option from the form
         If UnitConverter.MixedRadioButton.Checked = True Then
 
-            ' Zero and every negative value are below 1, so they also go scientific; for example
-            ' 0.5 gives 5.00E-01 and -2000 gives -2.00E+03, while 12.3456789 gives 12.3457.
-            If Nr < 1 Then
+            ' Values under 1 in size, zero among them, go scientific; for example 0.5 gives 5.00E-01
+            ' and -0.5 gives -5.00E-01, while 12.3456789 gives 12.3457 and -2000 gives -2,000.0000.
+            If Math.Abs(Nr) < 1 Then
                 ResultNr = Format(Nr, "Scientific") 'Format in scientific format
             Else
                 ' Group separators and decimal mark follow the current culture, so 1234.5 becomes

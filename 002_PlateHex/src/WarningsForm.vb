@@ -12,12 +12,13 @@ Public Class WarningsForm
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Any error from CheckForErrors is discarded without a message.
+        ' An error from CheckForErrors is shown, and the list may then be partial.
         On Error GoTo Elabora
         CheckForErrors()
 
         Exit Sub
 Elabora:
+        MsgBox("An error has occurred " & Err.Description, MsgBoxStyle.Critical)
 
     End Sub
 

@@ -192,9 +192,10 @@ Module summaryexp
 
 
 
-        ' The path is taken as it is from exportxls.Text25. A failed save is not reported, and the
-        ' close and quit below still run.
+        ' The path is taken as it is from exportxls.Text25. A failed save (or an earlier failed
+        ' step) is reported, and the close and quit below still run.
         xlBook.SaveAs(exportxls.Text25.Text)
+        If Err.Number <> 0 Then MsgBox("The workbook could not be written: " & Err.Description, MsgBoxStyle.Critical)
 
         xlSheet = Nothing
 
