@@ -118,11 +118,7 @@ Public Class SimsForm
 
             Dim UFolder As String = Application.StartupPath & "\Sims\" & CSelection
             If Directory.Exists(UFolder) Then
-                Dim sFile As String
-                For Each sFile In Directory.GetFiles(UFolder)
-                    File.Delete(sFile)
-                Next
-                ' The folder goes with anything left in it, subfolders too. Errors are swallowed by
+                ' The folder goes with everything in it, subfolders too. Errors are swallowed by
                 ' On Error Resume Next.
                 System.IO.Directory.Delete(UFolder, True)
             End If
