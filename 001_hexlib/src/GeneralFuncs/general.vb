@@ -6,23 +6,20 @@ Public Class general
 
 
     Public Function DeleteFilesInsideFolder(ByVal target_folder_path As String)
-        Dim fun_result = Nothing
         Dim MyFiles() As String
         MyFiles = Directory.GetFiles(target_folder_path)
-        Dim Cfile = ""
         ' A failed delete is ignored so the remaining files are still tried; subfolders are not
         ' touched.
-        For Each Cfile In MyFiles
+        For Each Cfile As String In MyFiles
             Try
                 File.Delete(Cfile)
             Catch ex As Exception
             End Try
         Next
-        Return fun_result
+        Return Nothing
     End Function
 
     Public Function CreateNewFolder(ByVal target_folder_path_and_Name As String)
-        Dim fun_result = Nothing
         Try
             If Not Directory.Exists(target_folder_path_and_Name) Then
                 ' Missing parent folders are created as well.
@@ -32,20 +29,20 @@ Public Class general
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Folder Creation Error")
         End Try
 
-        Return fun_result
+        Return Nothing
     End Function
 
 
     Public Function CountFilesInFolder(ByVal target_folder_path As String, ByVal file_extension As String)
         Dim fun_result = Nothing
         Try
-            Dim tbcount = 0
+            Dim file_count = 0
             If Directory.Exists(target_folder_path) Then
                 ' file_extension is a search pattern such as "*.csv"; a missing folder gives 0, an
                 ' error gives Nothing.
-                tbcount = (Directory.GetFiles(target_folder_path, file_extension)).Count
+                file_count = Directory.GetFiles(target_folder_path, file_extension).Count
             End If
-            fun_result = tbcount
+            fun_result = file_count
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
@@ -58,9 +55,6 @@ Public Class general
     Private Shared ReadOnly r As New Random
 
     Public Function randomcolor() As Color
-        Dim fun_result As Color
-
-
         Dim colors As New List(Of Color)
         colors.Add(Color.AliceBlue)
         colors.Add(Color.AntiqueWhite)
@@ -71,25 +65,18 @@ Public Class general
         colors.Add(Color.WhiteSmoke)
 
         ' WhiteSmoke is listed twice, so it is picked 2 times in 7.
-        fun_result = colors(r.Next(0, colors.Count))
-
-        Return fun_result
+        Return colors(r.Next(0, colors.Count))
     End Function
 
     Function subExportDGVToCSV(ByVal strExportFileName As String, ByVal DataGridView As DataGridView, Optional ByVal blnWriteColumnHeaderNames As Boolean = False, Optional ByVal strDelimiterType As String = ",") As Object
-        Dim functionReturnValue As Object = Nothing
         Dim writer As StreamWriter
         Dim col As Integer
         Dim row As Integer
         Dim colMax As Integer
         Dim strLine As String
-        Dim strDelimiter As String
 
         ' An existing file of this name is overwritten.
         writer = File.CreateText(strExportFileName)
-
-        strDelimiter = strDelimiterType 'Default = Comma
-
 
         colMax = DataGridView.Columns.Count - 1
         strLine = ""
@@ -99,7 +86,7 @@ Public Class general
         If blnWriteColumnHeaderNames Then
             For col = 0 To colMax
                 ' The delimiter is removed from header text so it cannot shift columns.
-                strLine = strLine & Replace(DataGridView.Columns(col).HeaderText, strDelimiter, "") & IIf(col < colMax, strDelimiter, "")
+                strLine = strLine & Replace(DataGridView.Columns(col).HeaderText, strDelimiterType, "") & IIf(col < colMax, strDelimiterType, "")
             Next
             writer.WriteLine(strLine)
         End If
@@ -111,7 +98,7 @@ Public Class general
             For row = 0 To DataGridView.Rows.Count - 1
                 strLine = ""
                 For col = 0 To colMax
-                    strLine = strLine & Replace(DataGridView.Rows(row).Cells(col).Value, strDelimiter, "") & IIf(col < colMax, strDelimiter, "")
+                    strLine = strLine & Replace(DataGridView.Rows(row).Cells(col).Value, strDelimiterType, "") & IIf(col < colMax, strDelimiterType, "")
                 Next col
                 writer.WriteLine(strLine)
             Next
@@ -119,11 +106,10 @@ Public Class general
             writer.Close()
         End Try
         MsgBox("Exported to: " & strExportFileName, MsgBoxStyle.Information)
-        Return functionReturnValue
+        Return Nothing
     End Function
 
     Function SaveGridData(ByRef ThisGrid As DataGridView, ByVal Filename As String) As Object
-        Dim functionReturnValue As Object = Nothing
         ' SelectAll only reaches every cell when MultiSelect is on.
         ThisGrid.MultiSelect = True 'select all cells
         ThisGrid.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
@@ -131,26 +117,24 @@ Public Class general
         ' Trimming the trailing line break keeps LoadGridData from adding an empty last row.
         IO.File.WriteAllText(Filename, ThisGrid.GetClipboardContent().GetText().TrimEnd()) ' remove trailing whitespace
         ThisGrid.ClearSelection()
-        Return functionReturnValue
+        Return Nothing
     End Function
 
     Function LoadGridData(ByRef ThisGrid As DataGridView, ByVal Filename As String) As Object
-        Dim functionReturnValue As Object = Nothing
         ThisGrid.Rows.Clear()
         ' Rows are split on the same line break and tabs that SaveGridData writes, so the two
         ' round-trip.
         For Each row As String In My.Computer.FileSystem.ReadAllText(Filename).Split({Environment.NewLine}, StringSplitOptions.None)
             ThisGrid.Rows.Add(Split(row, vbTab))
         Next
-        Return functionReturnValue
+        Return Nothing
     End Function
 
     Function ImportCsvToDataGrid(ByVal dg As DataGridView, ByVal Fname As String) As Object
-        Dim functionReturnValue As Object = Nothing
         ' The file is read as ASCII.
         Dim reader As StreamReader = New StreamReader(Fname, System.Text.Encoding.ASCII)
         Dim s As String = ""
-        Dim linecount As Integer = Nothing
+        Dim linecount As Integer = 0
 
 
         ' The file is closed even when a line does not fit the grid.
@@ -171,16 +155,15 @@ Public Class general
             reader.Close()
         End Try
 
-        Return functionReturnValue
+        Return Nothing
     End Function
 
     Function CopyDataGridViewToClipboard(ByRef dgv As DataGridView) As Object
-        Dim functionReturnValue As Object = Nothing
         Dim s As String = ""
         ' Needs at least one visible column; with none, col is Nothing and the next line throws.
         Dim col As DataGridViewColumn = NextVisibleColumn(dgv, Nothing)
         Do
-            s &= col.HeaderText & Chr(9)
+            s &= col.HeaderText & vbTab
             col = NextVisibleColumn(dgv, col)
         Loop While col IsNot Nothing
         ' Drops the tab after the last header.
@@ -194,7 +177,7 @@ Public Class general
                 If (row.Cells(col.Index).Value IsNot Nothing) Then
                     s &= row.Cells(col.Index).Value.ToString
                 End If
-                s &= Chr(9)
+                s &= vbTab
                 col = NextVisibleColumn(dgv, col)
                 If col Is Nothing Then
                     Exit Do
@@ -210,7 +193,7 @@ Public Class general
         Clipboard.SetDataObject(da, True)
         MsgBox("Copied to Clipboard!", vbInformation, "Copy")
 
-        Return functionReturnValue
+        Return Nothing
     End Function
 
     ''' <summary>
@@ -223,35 +206,27 @@ Public Class general
 
     Public Function FormatMyNumber(No As Object, Optional ByVal n_dec As Integer = 3) As String
 
-        Dim fun_result As String = Nothing
-
         ' Values of 1 and above get n_dec decimals; anything below 1, including zero and
         ' negatives, is shown in scientific form, e.g. 0.5 gives "5.00E-01".
         If No > 1 Then
-            fun_result = FormatNumber(No, n_dec)
+            Return FormatNumber(No, n_dec)
         ElseIf No < 1 Then
-            fun_result = Format(No, "Scientific")
+            Return Format(No, "Scientific")
         Else
-            fun_result = FormatNumber(No, n_dec)
+            Return FormatNumber(No, n_dec)
         End If
-
-        Return fun_result
 
     End Function
 
     Public Function GenerateUniqueID()
-        Dim fun_result = Nothing
         ' "N" gives 32 hex digits with no hyphens.
-        fun_result = System.Guid.NewGuid().ToString("N")
-        Return fun_result
+        Return System.Guid.NewGuid().ToString("N")
     End Function
 
     Public Function RemoveGUID_FromString(ByVal str As String)
-        Dim fun_result = Nothing
         ' Takes the text between the first and second underscore, so "a_b_c" gives "b"; input
         ' without an underscore throws.
-        fun_result = str.Split(New Char() {CChar("_")})(1)
-        Return fun_result
+        Return str.Split(New Char() {"_"c})(1)
 
     End Function
 

@@ -8,7 +8,7 @@ Public Class TemperatureCrossPlotter
                                          ByVal SideA_T1 As Double, ByVal SideA_T2 As Double,
                                          ByVal SideB_T1 As Double, ByVal SideB_T2 As Double,
                                          ByVal SideA_Name As String, ByVal SideB_Name As String,
-                                         ByVal TemperatureUnt As String,
+                                         ByVal TemperatureUnit As String,
                                          Optional ByVal LogListBox As ListBox = Nothing)
 
 
@@ -74,12 +74,6 @@ Public Class TemperatureCrossPlotter
             Detect_Hot_Cold_Sides(SideA_T1, SideA_T2, SideB_T1, SideB_T2, SideA_Name,
                                   SideB_Name, HotSideName, ColdSideName)
 
-            'Load Temperature data into variables.
-            Dim HotSideInletTemp = SideA_T1
-            Dim HotSideExitTemp = SideA_T2
-            Dim ColdSideInletTemp = SideB_T1
-            Dim ColdSideExitTemp = SideB_T2
-
             ' The form is shown modelessly, so this call returns without waiting for the window to
             ' close.
             If Not PlotForm.Visible Then PlotForm.Visible = True
@@ -88,44 +82,44 @@ Public Class TemperatureCrossPlotter
             PlotForm.Chart1.Titles.Add(FlowArrangement)
             PlotForm.Chart1.Titles(0).Font = New Font("Microsoft Sans Serif", 12, FontStyle.Bold)
             PlotForm.Chart1.Titles(0).ForeColor = Drawing.Color.Purple
-            Dim SeriesL As New Series
-            Dim SeriesR As New Series
-            SeriesL.Name = ColdSideName & " (Cold Side Profile)"
-            SeriesR.Name = HotSideName & " (Hot Side Profile)"
-            ' SeriesR carries side B's temperatures and SeriesL side A's (see below), so a hot side A
-            ' names them the other way round.
+            Dim SideASeries As New Series
+            Dim SideBSeries As New Series
+            SideASeries.Name = ColdSideName & " (Cold Side Profile)"
+            SideBSeries.Name = HotSideName & " (Hot Side Profile)"
+            ' Each series carries its own side's temperatures (see below), so a hot side A names them
+            ' the other way round.
             If HotSideName = SideA_Name And HotSideName <> SideB_Name Then
-                SeriesL.Name = HotSideName & " (Hot Side Profile)"
-                SeriesR.Name = ColdSideName & " (Cold Side Profile)"
+                SideASeries.Name = HotSideName & " (Hot Side Profile)"
+                SideBSeries.Name = ColdSideName & " (Cold Side Profile)"
             End If
 
 
-            SeriesL.ChartType = SeriesChartType.Line
-            SeriesR.ChartType = SeriesChartType.Line
+            SideASeries.ChartType = SeriesChartType.Line
+            SideBSeries.ChartType = SeriesChartType.Line
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY = New Axis
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY.IsMarginVisible = False
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY2 = New Axis
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY2.IsMarginVisible = False
             ' The temperature range goes on the fresh axes above, which would otherwise drop it.
-            PlotForm.Chart1.ChartAreas(0).AxisY.Maximum = Max(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
-            PlotForm.Chart1.ChartAreas(0).AxisY.Minimum = Min(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
-            PlotForm.Chart1.ChartAreas(0).AxisY2.Maximum = Max(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
-            PlotForm.Chart1.ChartAreas(0).AxisY2.Minimum = Min(ColdSideInletTemp, ColdSideExitTemp, HotSideInletTemp, HotSideExitTemp)
+            PlotForm.Chart1.ChartAreas(0).AxisY.Maximum = Max(SideB_T1, SideB_T2, SideA_T1, SideA_T2)
+            PlotForm.Chart1.ChartAreas(0).AxisY.Minimum = Min(SideB_T1, SideB_T2, SideA_T1, SideA_T2)
+            PlotForm.Chart1.ChartAreas(0).AxisY2.Maximum = Max(SideB_T1, SideB_T2, SideA_T1, SideA_T2)
+            PlotForm.Chart1.ChartAreas(0).AxisY2.Minimum = Min(SideB_T1, SideB_T2, SideA_T1, SideA_T2)
             PlotForm.Chart1.ChartAreas(0).AxisX.Minimum = 0
             PlotForm.Chart1.ChartAreas(0).AxisX.Maximum = 100
 
 
-            PlotForm.Chart1.ChartAreas(0).AxisX.Title = "Temperature Profile (" & TemperatureUnt & ")"
+            PlotForm.Chart1.ChartAreas(0).AxisX.Title = "Temperature Profile (" & TemperatureUnit & ")"
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisX.LabelStyle.Enabled = False
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY.LabelStyle.Enabled = True
 
-            PlotForm.Chart1.ChartAreas("ChartArea1").AxisY2.Enabled = DataVisualization.Charting.AxisEnabled.True
+            PlotForm.Chart1.ChartAreas("ChartArea1").AxisY2.Enabled = AxisEnabled.True
             PlotForm.Chart1.ChartAreas("ChartArea1").AxisY2.LabelStyle.Enabled = True
 
-            ' SeriesR is added first, so it becomes Series(0) and SeriesL becomes Series(1). Every
-            ' index-based call below depends on this order.
-            PlotForm.Chart1.Series.Add(SeriesR)
-            PlotForm.Chart1.Series.Add(SeriesL)
+            ' SideBSeries is added first, so it becomes Series(0) and SideASeries becomes Series(1).
+            ' Every index-based call below depends on this order.
+            PlotForm.Chart1.Series.Add(SideBSeries)
+            PlotForm.Chart1.Series.Add(SideASeries)
 
             PlotForm.Chart1.Series(0).IsValueShownAsLabel = True
             PlotForm.Chart1.Series(0).BorderWidth = 3
@@ -136,17 +130,17 @@ Public Class TemperatureCrossPlotter
             ' side B left to right. In counter-current flow, side A's exit is placed at 10 and its
             ' inlet at 90, so the two streams run in opposite directions.
             If FlowArrangement = "Counter Current Flow" Then
-                PlotForm.Chart1.Series(0).Points.AddXY(10, ColdSideInletTemp)
-                PlotForm.Chart1.Series(0).Points.AddXY(90, ColdSideExitTemp)
-                PlotForm.Chart1.Series(1).Points.AddXY(10, HotSideExitTemp)
-                PlotForm.Chart1.Series(1).Points.AddXY(90, HotSideInletTemp)
+                PlotForm.Chart1.Series(0).Points.AddXY(10, SideB_T1)
+                PlotForm.Chart1.Series(0).Points.AddXY(90, SideB_T2)
+                PlotForm.Chart1.Series(1).Points.AddXY(10, SideA_T2)
+                PlotForm.Chart1.Series(1).Points.AddXY(90, SideA_T1)
             End If
 
             If FlowArrangement = "Co-Current Flow" Then
-                PlotForm.Chart1.Series(0).Points.AddXY(10, ColdSideInletTemp)
-                PlotForm.Chart1.Series(0).Points.AddXY(90, ColdSideExitTemp)
-                PlotForm.Chart1.Series(1).Points.AddXY(10, HotSideInletTemp)
-                PlotForm.Chart1.Series(1).Points.AddXY(90, HotSideExitTemp)
+                PlotForm.Chart1.Series(0).Points.AddXY(10, SideB_T1)
+                PlotForm.Chart1.Series(0).Points.AddXY(90, SideB_T2)
+                PlotForm.Chart1.Series(1).Points.AddXY(10, SideA_T1)
+                PlotForm.Chart1.Series(1).Points.AddXY(90, SideA_T2)
 
             End If
 
@@ -160,7 +154,7 @@ Public Class TemperatureCrossPlotter
             PlotForm.Chart1.ChartAreas(0).AxisY.MajorGrid.Enabled = False
 
 
-            'COLOR SeriesR and SeriesL
+            'COLOR SideBSeries and SideASeries
             If (HotSideName = SideA_Name And ColdSideName = SideB_Name) Then
 
                 'Set Labels and colors for Hot and Cold Sides
@@ -214,21 +208,21 @@ Public Class TemperatureCrossPlotter
             'CHECK FOR TEMPERATURE CROSSING
             'Note, we are returning a warning message if temperatures cross.
 
-            Dim IntersectionPL As String = Nothing
+            Dim IntersectionPoint As String = Nothing
             Dim TemperatureCrossed As Boolean = False
 
             ' These segment endpoints must match the points plotted above, or the reported
             ' intersection would not match the chart.
             If FlowArrangement = "Co-Current Flow" Then
-                TemperatureCrossed = SegmentsIntersect(10, HotSideInletTemp, 90, HotSideExitTemp, 10, ColdSideInletTemp, 90, ColdSideExitTemp, IntersectionPL)
+                TemperatureCrossed = SegmentsIntersect(10, SideA_T1, 90, SideA_T2, 10, SideB_T1, 90, SideB_T2, IntersectionPoint)
             End If
 
             If FlowArrangement = "Counter Current Flow" Then
-                TemperatureCrossed = SegmentsIntersect(10, HotSideExitTemp, 90, HotSideInletTemp, 10, ColdSideInletTemp, 90, ColdSideExitTemp, IntersectionPL)
+                TemperatureCrossed = SegmentsIntersect(10, SideA_T2, 90, SideA_T1, 10, SideB_T1, 90, SideB_T2, IntersectionPoint)
             End If
 
             If TemperatureCrossed And LogListBox IsNot Nothing Then
-                LogListBox.Items.Insert(0, "WARNING: Possible Temperature cross detected. Lines will intersect at " & IntersectionPL)
+                LogListBox.Items.Insert(0, "WARNING: Possible Temperature cross detected. Lines will intersect at " & IntersectionPoint)
             ElseIf LogListBox IsNot Nothing Then
                 Dim ListCount = LogListBox.Items.Count
                 If ListCount > 0 Then
@@ -245,8 +239,7 @@ Public Class TemperatureCrossPlotter
                 End If
 
             ElseIf TemperatureCrossed And LogListBox Is Nothing Then
-                MsgBox("WARNING: Possible Temperature cross detected. Lines will intersect at " & IntersectionPL, MsgBoxStyle.Information, "Temperature Cross Warning")
-            Else
+                MsgBox("WARNING: Possible Temperature cross detected. Lines will intersect at " & IntersectionPoint, MsgBoxStyle.Information, "Temperature Cross Warning")
             End If
 
         Catch ex As Exception
