@@ -7,7 +7,7 @@ Option Explicit On
 Friend Class Calc1Form
 	Inherits System.Windows.Forms.Form
 	
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc1Button.Click
+	Private Sub Calc1Button_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc1Button.Click
 		
 		Try
 			Calc2Button.BackColor = System.Drawing.Color.Blue
@@ -34,7 +34,7 @@ Friend Class Calc1Form
     ''' <summary>
     ''' Unlike Calc1Button, this button does not move the highlight.
     ''' </summary>
-    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CalcFlowButton.Click
+    Private Sub CalcFlowButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CalcFlowButton.Click
 
         Dim MassFlowHValue As Double, MassFlowCValue As Double
 
@@ -55,7 +55,7 @@ Friend Class Calc1Form
 	End Sub
 	
 	
-	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc2Button.Click
+	Private Sub Calc2Button_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc2Button.Click
 		
 		Try
 			' change background colour for button
@@ -83,7 +83,7 @@ Friend Class Calc1Form
         
     End Sub
 
-    Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc3Button.Click
+    Private Sub Calc3Button_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc3Button.Click
 		
 		Try
 			Calc2Button.BackColor = System.Drawing.Color.WhiteSmoke
@@ -107,7 +107,7 @@ Friend Class Calc1Form
         
     End Sub
 
-    Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc4Button.Click
+    Private Sub Calc4Button_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc4Button.Click
 
         Try
             Calc3Button.BackColor = System.Drawing.Color.WhiteSmoke
@@ -133,7 +133,7 @@ Friend Class Calc1Form
     End Sub
 	
 	
-	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackButton.Click
+	Private Sub BackButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackButton.Click
         
 		' Any failing step is skipped without a message.
 		On Error Resume Next
@@ -145,7 +145,7 @@ Friend Class Calc1Form
     End Sub
 	
 	
-	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
+	Private Sub NextButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
 		
 		On Error Resume Next
 
@@ -175,7 +175,7 @@ Friend Class Calc1Form
 			
 	End Sub
 
-    Private Sub Form5_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub Calc1Form_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         
         On Error Resume Next
 

@@ -1,6 +1,6 @@
 Friend Class Calc2Form
     Inherits System.Windows.Forms.Form
-    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc5Button.Click
+    Private Sub Calc5Button_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc5Button.Click
         Try
             ' Only recolors the buttons to point the user at step 6; nothing is calculated here.
             Calc6Button.BackColor = System.Drawing.Color.Blue
@@ -15,7 +15,7 @@ Friend Class Calc2Form
             MsgBox("An error has occurred " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
-    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc6Button.Click
+    Private Sub Calc6Button_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc6Button.Click
         Try
             ' Moves the highlight from step 6 to Next.
             Calc6Button.BackColor = System.Drawing.Color.WhiteSmoke
@@ -32,7 +32,7 @@ Friend Class Calc2Form
             MsgBox("An error has occurred " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
-    Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
+    Private Sub NextButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
         On Error Resume Next
         Calc3Form.Show()
 
@@ -44,13 +44,13 @@ Friend Class Calc2Form
         ' The form is hidden rather than closed, so its controls and values stay in place.
         Visible = False
     End Sub
-    Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackButton.Click
+    Private Sub BackButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackButton.Click
         On Error Resume Next
         Visible = False
         Calc1Form.Visible = True
         Calc1Form.BringToFront()
     End Sub
-    Private Sub Form8_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub Calc2Form_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' Any error, such as a missing saved example file, is skipped and loading goes on with the
         ' next statement.
         On Error Resume Next

@@ -8,7 +8,7 @@ Option Explicit On
 Friend Class Calc3Form
     Inherits System.Windows.Forms.Form
 
-    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc7Button.Click
+    Private Sub Calc7Button_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Calc7Button.Click
         Try
             ' Moves the highlight from step 7 to Next.
             Calc7Button.BackColor = System.Drawing.Color.WhiteSmoke
@@ -25,7 +25,7 @@ Friend Class Calc3Form
         End Try
     End Sub
 
-    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
+    Private Sub NextButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
         On Error Resume Next
         SummaryForm.Show()
         SummaryForm.BringToFront()
@@ -34,7 +34,7 @@ Friend Class Calc3Form
         Visible = False
     End Sub
 
-    Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackButton.Click
+    Private Sub BackButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackButton.Click
         On Error Resume Next
         Visible = False
         Calc2Form.Visible = True

@@ -139,7 +139,7 @@ End Sub
 ''' Runs on every change of SIUnitsOption.Checked, including when it is cleared, and sets the SI
 ''' flags without reading Checked. This option always uses Kelvin captions.
 ''' </summary>
-Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SIUnitsOption.CheckedChanged
+Private Sub SIUnitsOption_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SIUnitsOption.CheckedChanged
     On Error Resume Next
     SIUnits = True
     USUnits = False
@@ -183,7 +183,7 @@ End Sub
 ''' Runs on every change of USUnitsOption.Checked, including when it is cleared, and sets the US
 ''' flags and Fahrenheit captions without reading Checked.
 ''' </summary>
-Private Sub Option2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles USUnitsOption.CheckedChanged
+Private Sub USUnitsOption_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles USUnitsOption.CheckedChanged
     On Error Resume Next
     SIUnits = False
     USUnits = True

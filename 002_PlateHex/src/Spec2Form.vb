@@ -37,7 +37,7 @@ Partial Class Spec2Form
     End Sub
 
     'Next Button
-    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
+    Private Sub NextButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
         On Error Resume Next
         'Close all other forms before opening Calculations
         Calc1Form.Close()

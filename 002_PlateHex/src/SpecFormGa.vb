@@ -22,7 +22,7 @@ Partial Friend Class SpecForm
         Me.Refresh()
     End Sub
 
-    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
+    Private Sub NextButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NextButton.Click
         'Display next screen
 
         If Not GlobalModule.EnergyBalanced Then
@@ -127,7 +127,7 @@ Partial Friend Class SpecForm
         setunits()
     End Sub
 	
-    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub SpecForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' Parents this form to SoftwareMainForm before anything is shown.
         Me.MdiParent = SoftwareMainForm
@@ -196,7 +196,7 @@ Partial Friend Class SpecForm
 
     End Sub
 	
-    Private Sub Check1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcHT1Check.CheckedChanged
+    Private Sub CalcHT1Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcHT1Check.CheckedChanged
         On Error Resume Next
         'TH1 is checked and therefore not available for inputs
 
@@ -237,7 +237,7 @@ Partial Friend Class SpecForm
     ''' <summary>
     ''' Same rules as CalcHT1Check, applied to the hot outlet temperature.
     ''' </summary>
-    Private Sub Check2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcHT2Check.CheckedChanged
+    Private Sub CalcHT2Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcHT2Check.CheckedChanged
         'TH2 is checked and therefore not available for inputs
         If CalcHT2Check.Checked Then
             TH2Text.Text = 0
@@ -266,7 +266,7 @@ Partial Friend Class SpecForm
     ''' <summary>
     ''' Same rules as CalcHT1Check, applied to the cold inlet temperature.
     ''' </summary>
-    Private Sub Check3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcCT1Check.CheckedChanged
+    Private Sub CalcCT1Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcCT1Check.CheckedChanged
         'TC1 is checked and therefore not available for inputs
         If CalcCT1Check.Checked Then
             TC1Text.Text = 0
@@ -296,7 +296,7 @@ Partial Friend Class SpecForm
     ''' <summary>
     ''' Same rules as CalcHT1Check, applied to the cold outlet temperature.
     ''' </summary>
-    Private Sub Check4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcCT2Check.CheckedChanged
+    Private Sub CalcCT2Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcCT2Check.CheckedChanged
         'TC2 is checked and therefore not available for inputs
         If CalcCT2Check.Checked Then
             TC2Text.Text = 0

@@ -10,12 +10,11 @@ Partial Friend Class SummaryForm
     ''' Every value is copied from the spec and calculation forms once, at load time. Later edits on
     ''' those forms do not show here until this form is loaded again.
     ''' </summary>
-    Private Sub Form4_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub SummaryForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' Any runtime error below, such as Lv, Lh or Dp text that does not convert to a number,
         ' skips only that statement and loading carries on, so a bad value leaves a label
         ' unchanged or a variable at zero instead of stopping the form.
         On Error Resume Next
-        'This is the Load Event for Form 4
         Me.MdiParent = SoftwareMainForm
         ' These unit labels are cleared first so that Lp and Lw show no unit when the length unit
         ' is neither "m" nor "in".
