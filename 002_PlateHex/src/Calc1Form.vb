@@ -279,8 +279,8 @@ Friend Class Calc1Form
 
     ''' <summary>
     ''' These locals shadow the shared TC1, TC2, TH1 and TH2, which this handler leaves unchanged.
-    ''' The call is late bound; if it fails, On Error Resume Next hides the failure, and then no
-    ''' chart appears and no message is shown.
+    ''' If the call fails, On Error Resume Next hides the failure, and then no chart appears and no
+    ''' message is shown.
     ''' </summary>
     Private Sub ChartButton_Click(sender As System.Object, e As System.EventArgs) Handles ChartButton.Click
 
@@ -300,8 +300,8 @@ Friend Class Calc1Form
         ComponentC = SpecForm.ComponentCText.Text
         ComponentH = SpecForm.ComponentHText.Text
 
-        Dim ClassObject As Object = New hexlib.TemperatureCross.TemperatureCrossPlotter
-        ClassObject.PlotTemperatureCross(CoCurrent, CounterCurrent, TC1, TC2, TH1, TH2, ComponentC, ComponentH, TemperatureUnit)
+        Dim Plotter As New hexlib.TemperatureCross.TemperatureCrossPlotter
+        Plotter.PlotTemperatureCross(CoCurrent, CounterCurrent, TC1, TC2, TH1, TH2, ComponentC, ComponentH, TemperatureUnit)
 
     End Sub
 

@@ -39,7 +39,7 @@ Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs A
                 SpecForm.CFoulingUnitLabel.Text = "m2'K/W"
                 ' One temperature flag is set and the other cleared. Both False means Fahrenheit.
                 UnitIsCel = False
-                UnitIsKilven = True
+                UnitIsKelvin = True
             Else
                 SpecForm.TempLabel.Text = "'C"
                 SpecForm.Label4.Text = "'C"
@@ -54,7 +54,7 @@ Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs A
                 SpecForm.HFoulingUnitLabel.Text = "m2'C/W"
                 SpecForm.CFoulingUnitLabel.Text = "m2'C/W"
                 UnitIsCel = True
-                UnitIsKilven = False
+                UnitIsKelvin = False
 		End If
         SpecForm.Label10.Text = "kg/hr"
         SpecForm.Label12.Text = "kg/hr"
@@ -117,7 +117,7 @@ Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs A
         ' Command4 on the specification form is shown only with SI units.
         SpecForm.Command4.Visible = False
         UnitIsCel = False
-        UnitIsKilven = False
+        UnitIsKelvin = False
         SpecForm.DutyUnitLabel.Text = "Btu/hr"
 	End If
     setunits()
@@ -175,7 +175,7 @@ Private Sub SIUnitsOption_CheckedChanged(ByVal eventSender As System.Object, ByV
         Spec2Form.ChSpacingUnitLabel.Text = "mm"
         Spec2Form.PortDiaUnitLabel.Text = "mm"
         UnitIsCel = False
-        UnitIsKilven = True
+        UnitIsKelvin = True
     End If
 End Sub
 
@@ -219,7 +219,7 @@ Private Sub USUnitsOption_CheckedChanged(ByVal eventSender As System.Object, ByV
         Spec2Form.ChSpacingUnitLabel.Text = "in"
         Spec2Form.PortDiaUnitLabel.Text = "in"
         UnitIsCel = False
-        UnitIsKilven = False
+        UnitIsKelvin = False
     End If
 End Sub
 
@@ -260,13 +260,13 @@ End Sub
             TemperatureUnit = f.ReadLine
 
             If TemperatureUnit = "'K" Then
-                UnitIsKilven = True
+                UnitIsKelvin = True
                 UnitIsCel = False
             ElseIf TemperatureUnit = "'C" Then
-                UnitIsKilven = False
+                UnitIsKelvin = False
                 UnitIsCel = True
             ElseIf TemperatureUnit = "'F" Then
-                UnitIsKilven = False
+                UnitIsKelvin = False
                 UnitIsCel = False
             End If
 

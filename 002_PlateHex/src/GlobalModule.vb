@@ -12,7 +12,7 @@ Module GlobalModule
     ''' </summary>
     Public SIUnits As Boolean
     Public USUnits As Boolean
-    Public UnitIsKilven As Boolean = False
+    Public UnitIsKelvin As Boolean = False
     Public UnitIsCel As Boolean = False
     Public MassFlowUnit As String = Nothing
     Public VelocityUnit As String = Nothing
@@ -59,7 +59,7 @@ Module GlobalModule
             MassFlowUnit = "kg/hr"
             VelocityUnit = "m/s"
             If UnitIsCel = True Then TemperatureUnit = "'C"
-            If UnitIsKilven = True Then TemperatureUnit = "'K"
+            If UnitIsKelvin = True Then TemperatureUnit = "'K"
             CpUnit = "J/kg" & TemperatureUnit
             KUnit = "W/m'K"
             ViscUnit = "kg/m s"
@@ -114,8 +114,8 @@ Module GlobalModule
                     Dim form As System.Windows.Forms.Form = Application.OpenForms(i)
                     ' FormMain and SoftwareMainForm stay open. Every other open form above index 0
                     ' is closed.
-                    Dim globline As Boolean = Application.OpenForms(i).Name <> "FormMain" And Application.OpenForms.Item(i).Name <> "SoftwareMainForm"
-                    If globline Then
+                    Dim ShouldClose As Boolean = Application.OpenForms(i).Name <> "FormMain" And Application.OpenForms.Item(i).Name <> "SoftwareMainForm"
+                    If ShouldClose Then
                         CloseWhenIdle(form)
                     End If
                 Next
@@ -171,8 +171,8 @@ Module GlobalModule
         Dim PrH As String = SpecForm.PrHText.Text
         Dim FoulH As String = SpecForm.FoulHText.Text
         Dim PHMax As String = SpecForm.PHMaxText.Text
-        Dim IgnoreVl As Boolean
-        If SpecForm.IgnoreHviscCheck.Checked Then IgnoreVl = True Else IgnoreVl = False
+        Dim IgnoreHvisc As Boolean
+        If SpecForm.IgnoreHviscCheck.Checked Then IgnoreHvisc = True Else IgnoreHvisc = False
 
         Dim CPC As String = SpecForm.CpCText.Text
         Dim KC As String = SpecForm.KCText.Text
@@ -181,8 +181,8 @@ Module GlobalModule
         Dim PrC As String = SpecForm.PrCText.Text
         Dim FoulC As String = SpecForm.FoulCText.Text
         Dim PCMax As String = SpecForm.PCMaxText.Text
-        Dim IgnoreVg As Boolean
-        If SpecForm.IgnoreCviscCheck.Checked Then IgnoreVg = True Else IgnoreVg = False
+        Dim IgnoreCvisc As Boolean
+        If SpecForm.IgnoreCviscCheck.Checked Then IgnoreCvisc = True Else IgnoreCvisc = False
 
         Dim MFH As Double = SpecForm.MassFlowHText.Text
         Dim MFC As Double = SpecForm.MassFlowCText.Text
@@ -208,8 +208,8 @@ Module GlobalModule
         If MFC = "0" Then If SpecForm.CalcCMassFlowCheck.Checked = False Then WarningsForm.ListBox1.Items.Add("Cold Side Mass Flow rate is missing - Please specify or Check calculate check box") : ErrorsPresent = True
 
         ' Wall viscosity is required only while its ignore box is unchecked.
-        If IgnoreVl = False Then If SpecForm.Text15.Text = "0" Then WarningsForm.ListBox1.Items.Add("Hot Side Viscosity at wall is missing - Please specify or Check the check box to ignore it") : ErrorsPresent = True
-        If IgnoreVg = False Then If SpecForm.Text17.Text = "0" Then WarningsForm.ListBox1.Items.Add("Cold Side Viscosity at wall is missing - Please specify or Check the check box to ignore it") : ErrorsPresent = True
+        If IgnoreHvisc = False Then If SpecForm.Text15.Text = "0" Then WarningsForm.ListBox1.Items.Add("Hot Side Viscosity at wall is missing - Please specify or Check the check box to ignore it") : ErrorsPresent = True
+        If IgnoreCvisc = False Then If SpecForm.Text17.Text = "0" Then WarningsForm.ListBox1.Items.Add("Cold Side Viscosity at wall is missing - Please specify or Check the check box to ignore it") : ErrorsPresent = True
 
         Dim Aeff As String = Spec2Form.AreaEffText.Text
         Dim N As String = Spec2Form.NoPlatesText.Text
@@ -221,8 +221,8 @@ Module GlobalModule
         Dim CompPackLength As String = Spec2Form.CompPackLenTextBox.Text
         Dim Kp As String = Spec2Form.PlateKText.Text
         Dim NoPass As String = Spec2Form.NoPassesText.Text
-        Dim Thappa As String = Spec2Form.EnterAngleTextBox.Text
-        Dim ttinlet As String = Spec2Form.EnlargmentText.Text
+        Dim ChevronAngle As String = Spec2Form.EnterAngleTextBox.Text
+        Dim EnlargementFactor As String = Spec2Form.EnlargmentText.Text
 
         Dim Platetype As String = Spec2Form.PlateMaterialCombo.Text
         Dim Gaskettype As String = Spec2Form.GasketMaterialCombo.Text
@@ -241,8 +241,8 @@ Module GlobalModule
         If ChSpacing = "0" And CompPackLength = "0" Then WarningsForm.ListBox1.Items.Add("Both Channel Spacing and Compressed plate pack length are undefined - one of both variable need to be specified - Data input 1") : ErrorsPresent = True
         If Kp = "0" Or Kp = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Plate material thermal conductivity - Data input 1") : ErrorsPresent = True
         If NoPass = "0" Or NoPass = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Number of passes - Data input 1") : ErrorsPresent = True
-        If Thappa = "" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please select a Chevron angle - Data input 1") : ErrorsPresent = True
-        If ttinlet = "0" Or ttinlet = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Enlargement factor - Data input 1") : ErrorsPresent = True
+        If ChevronAngle = "" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please select a Chevron angle - Data input 1") : ErrorsPresent = True
+        If EnlargementFactor = "0" Or EnlargementFactor = Nothing Then WarningsForm.ListBox1.Items.Add("Please specify the Enlargement factor - Data input 1") : ErrorsPresent = True
 
         If Platetype = "" Then WarningsForm.ListBox1.Items.Add("Please select the Plate material - Data input 2") : ErrorsPresent = True
         If Gaskettype = "" Or Nothing Then WarningsForm.ListBox1.Items.Add("Please select the Gasket Material - Data input 2") : ErrorsPresent = True

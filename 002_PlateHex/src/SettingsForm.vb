@@ -29,13 +29,13 @@ Public Class SettingsForm
             TemperatureUnit = fs.ReadLine()
 
             If TemperatureUnit = "'K" Then
-                UnitIsKilven = True
+                UnitIsKelvin = True
                 UnitIsCel = False
             ElseIf TemperatureUnit = "'C" Then
-                UnitIsKilven = False
+                UnitIsKelvin = False
                 UnitIsCel = True
             ElseIf TemperatureUnit = "'F" Then
-                UnitIsKilven = False
+                UnitIsKelvin = False
                 UnitIsCel = False
             End If
             fs.Close()

@@ -15,11 +15,11 @@ Public Class SimsForm
         If resp = MsgBoxResult.Yes Then
             Dim CSelection As String
             CSelection = CasesListBox.SelectedItem
-            Dim textFile As String
-            For Each textFile In Directory.GetDirectories(Application.StartupPath & "\Sims\")
+            Dim CaseFolder As String
+            For Each CaseFolder In Directory.GetDirectories(Application.StartupPath & "\Sims\")
                 ' The recursive delete removes every case folder with its contents. Files placed
                 ' directly in Sims are kept.
-                Directory.Delete(textFile, True)
+                Directory.Delete(CaseFolder, True)
             Next
             Close()
         Else
@@ -31,24 +31,24 @@ Public Class SimsForm
                 MsgBox("Please Enter case name", MsgBoxStyle.Critical, "Case name required")
                 Exit Sub
             End If
-            Dim Csname As String
-            Csname = Application.StartupPath & "\Sims\"
+            Dim SimsPath As String
+            SimsPath = Application.StartupPath & "\Sims\"
             ' Each case is a folder under Sims named after the case. All three forms save into
             ' that same folder under the same name, and loading reads them back in the same order.
             ' The case goes into the grid only once it is saved.
-            Save_form_Serialize(FormMain, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
-            Save_form_Serialize(SpecForm, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
-            Save_form_Serialize(Spec2Form, Csname & CaseNameTextBox.Text, CaseNameTextBox.Text)
+            Save_form_Serialize(FormMain, SimsPath & CaseNameTextBox.Text, CaseNameTextBox.Text)
+            Save_form_Serialize(SpecForm, SimsPath & CaseNameTextBox.Text, CaseNameTextBox.Text)
+            Save_form_Serialize(Spec2Form, SimsPath & CaseNameTextBox.Text, CaseNameTextBox.Text)
             AddCaseToGrid(MultiCaseDisplayForm.DataGridView1, CaseNameTextBox.Text)
             FormatDataGridView(MultiCaseDisplayForm.DataGridView1)
             MultiCaseDisplayForm.CasesComboBox.Items.Add(CaseNameTextBox.Text)
             CasesListBox.Items.Clear()
-            Dim textFile As String
+            Dim CaseFolder As String
             ' The list is rebuilt from the folders on disk, so it shows every saved case in the
             ' order GetDirectories returns them.
-            For Each textFile In Directory.GetDirectories(Application.StartupPath & "\Sims\")
+            For Each CaseFolder In Directory.GetDirectories(Application.StartupPath & "\Sims\")
 
-                Dim fileInfo As New IO.DirectoryInfo(textFile)
+                Dim fileInfo As New IO.DirectoryInfo(CaseFolder)
                 Me.CasesListBox.Items.Add(fileInfo.Name)
             Next
             CaseNameTextBox.Clear()
@@ -60,10 +60,10 @@ Public Class SimsForm
 
         CasesListBox.Items.Clear()
         msgLabel.Text = ""
-        Dim textFile As String
-        For Each textFile In Directory.GetDirectories(Application.StartupPath & "\Sims\")
+        Dim CaseFolder As String
+        For Each CaseFolder In Directory.GetDirectories(Application.StartupPath & "\Sims\")
 
-            Dim fileInfo As New IO.DirectoryInfo(textFile)
+            Dim fileInfo As New IO.DirectoryInfo(CaseFolder)
             Me.CasesListBox.Items.Add(fileInfo.Name)
         Next
     End Sub
@@ -73,24 +73,24 @@ Public Class SimsForm
 
         If CasesListBox.SelectedIndex >= 0 Then
             CaseNameTextBox.Text = CasesListBox.Text
-            Dim Csname As String
-            Csname = Application.StartupPath & "\Sims\"
-            Load_form_DeSerialize(FormMain, Csname & CasesListBox.Text, CaseNameTextBox.Text)
-            Load_form_DeSerialize(SpecForm, Csname & CasesListBox.Text, CaseNameTextBox.Text)
-            Load_form_DeSerialize(Spec2Form, Csname & CasesListBox.Text, CaseNameTextBox.Text)
+            Dim SimsPath As String
+            SimsPath = Application.StartupPath & "\Sims\"
+            Load_form_DeSerialize(FormMain, SimsPath & CasesListBox.Text, CaseNameTextBox.Text)
+            Load_form_DeSerialize(SpecForm, SimsPath & CasesListBox.Text, CaseNameTextBox.Text)
+            Load_form_DeSerialize(Spec2Form, SimsPath & CasesListBox.Text, CaseNameTextBox.Text)
 
             ' The temperature unit globals are restored from the loaded label. Any other label
             ' text leaves them at their previous values.
             If SpecForm.TempLabel.Text = "'C" Then
-                UnitIsKilven = False
+                UnitIsKelvin = False
                 UnitIsCel = True
                 TemperatureUnit = "'C"
             ElseIf SpecForm.TempLabel.Text = "'K" Then
-                UnitIsKilven = True
+                UnitIsKelvin = True
                 UnitIsCel = False
                 TemperatureUnit = "'K"
             ElseIf SpecForm.TempLabel.Text = "'F" Then
-                UnitIsKilven = False
+                UnitIsKelvin = False
                 UnitIsCel = False
                 TemperatureUnit = "'F"
             End If

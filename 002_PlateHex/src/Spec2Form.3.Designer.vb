@@ -11,7 +11,7 @@ Partial Class Spec2Form
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.hFoulingButton = New System.Windows.Forms.Button()
         Me.UdButton = New System.Windows.Forms.Button()
-        Me.AddColdtoDBButton = New System.Windows.Forms.Button()
+        Me.AddPlatetoDBButton = New System.Windows.Forms.Button()
         Me.UserNuLabelButton = New System.Windows.Forms.Label()
         Me.ManufacturerDBButton = New System.Windows.Forms.Button()
         Me.refreshPictureBox = New System.Windows.Forms.PictureBox()
@@ -179,20 +179,20 @@ Partial Class Spec2Form
         Me.ToolTip1.SetToolTip(Me.UdButton, "Open Heat transfer coefficients database")
         Me.UdButton.UseVisualStyleBackColor = False
         '
-        'AddColdtoDBButton
+        'AddPlatetoDBButton
         '
-        Me.AddColdtoDBButton.BackColor = System.Drawing.Color.Indigo
-        Me.AddColdtoDBButton.FlatAppearance.BorderColor = System.Drawing.Color.Black
-        Me.AddColdtoDBButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.AddColdtoDBButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddColdtoDBButton.ForeColor = System.Drawing.Color.White
-        Me.AddColdtoDBButton.Location = New System.Drawing.Point(499, 507)
-        Me.AddColdtoDBButton.Name = "AddColdtoDBButton"
-        Me.AddColdtoDBButton.Size = New System.Drawing.Size(36, 33)
-        Me.AddColdtoDBButton.TabIndex = 89
-        Me.AddColdtoDBButton.Text = "+"
-        Me.ToolTip1.SetToolTip(Me.AddColdtoDBButton, "Load to User Database")
-        Me.AddColdtoDBButton.UseVisualStyleBackColor = False
+        Me.AddPlatetoDBButton.BackColor = System.Drawing.Color.Indigo
+        Me.AddPlatetoDBButton.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.AddPlatetoDBButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.AddPlatetoDBButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AddPlatetoDBButton.ForeColor = System.Drawing.Color.White
+        Me.AddPlatetoDBButton.Location = New System.Drawing.Point(499, 507)
+        Me.AddPlatetoDBButton.Name = "AddPlatetoDBButton"
+        Me.AddPlatetoDBButton.Size = New System.Drawing.Size(36, 33)
+        Me.AddPlatetoDBButton.TabIndex = 89
+        Me.AddPlatetoDBButton.Text = "+"
+        Me.ToolTip1.SetToolTip(Me.AddPlatetoDBButton, "Load to User Database")
+        Me.AddPlatetoDBButton.UseVisualStyleBackColor = False
         '
         'UserNuLabelButton
         '
@@ -1744,7 +1744,7 @@ Partial Class Spec2Form
         Me.ClientSize = New System.Drawing.Size(823, 561)
         Me.Controls.Add(Me.Label37)
         Me.Controls.Add(Me.UnitConverterLabel)
-        Me.Controls.Add(Me.AddColdtoDBButton)
+        Me.Controls.Add(Me.AddPlatetoDBButton)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.PlateImage)
         Me.Controls.Add(Me.Command3)

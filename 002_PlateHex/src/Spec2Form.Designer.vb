@@ -23,7 +23,7 @@ Partial Friend Class Spec2Form
     Friend WithEvents limitationTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents AddColdtoDBButton As System.Windows.Forms.Button
+    Friend WithEvents AddPlatetoDBButton As System.Windows.Forms.Button
     Friend WithEvents PlateTypeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ManufacturerTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label14 As System.Windows.Forms.Label

@@ -376,7 +376,7 @@ Partial Class Spec2Form
     ''' This copies the current plate specification into the plts form. Nothing is stored until the
     ''' user presses that form's add button.
     ''' </summary>
-    Private Sub AddColdtoDBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddColdtoDBButton.Click
+    Private Sub AddColdtoDBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddPlatetoDBButton.Click
         On Error Resume Next
         plts.Visible = True
         If SIUnits = True Then

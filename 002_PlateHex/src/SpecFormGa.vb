@@ -98,7 +98,7 @@ Partial Friend Class SpecForm
             Calc3Form.Label42.Text = "W/m2'C"
             Calc3Form.Label45.Text = "W/m2'C"
             UnitIsCel = True
-            UnitIsKilven = False
+            UnitIsKelvin = False
         ElseIf Label31.Text = "'C" Then
             TempLabel.Text = "'K"
             Label4.Text = "'K"
@@ -121,9 +121,9 @@ Partial Friend Class SpecForm
             Calc3Form.Label42.Text = "W/m2'K"
             Calc3Form.Label45.Text = "W/m2'K"
             UnitIsCel = False
-            UnitIsKilven = True
+            UnitIsKelvin = True
         End If
-        ' Runs after the labels and the UnitIsCel/UnitIsKilven flags have been switched.
+        ' Runs after the labels and the UnitIsCel/UnitIsKelvin flags have been switched.
         setunits()
     End Sub
 	

@@ -18,7 +18,7 @@ Module list
 		
 		ToFormList.Items.Clear()
 		
-		On Error GoTo list_Renamed
+		On Error GoTo ReadFailed
 		
 		' FreeFile gives an unused file number, which stays taken until FileClose releases it.
 		Filnr = FreeFile()
@@ -34,7 +34,7 @@ Module list
 		Exit Function
 ' Error 51 is cleared and the load goes on at the next statement. Any other error (a missing file,
 ' say) ends the load: resuming would re-enter the EOF loop for ever. No error reaches the caller.
-list_Renamed: 
+ReadFailed: 
         Select Case Err.Number
             Case 51
                 Err.Clear()
@@ -65,7 +65,7 @@ list_Renamed:
 		
 		ToFormList.Items.Clear()
 		
-		On Error GoTo list_Renamed
+		On Error GoTo ReadFailed
 		
 		filenr = FreeFile()
         FileOpen(filenr, SourceFile, OpenMode.Input)
@@ -76,7 +76,7 @@ list_Renamed:
 		FileClose(filenr)
 		
 		Exit Function
-list_Renamed: 
+ReadFailed: 
         Select Case Err.Number
             Case 51
                 Err.Clear()
@@ -105,7 +105,7 @@ list_Renamed:
 
         ToFormList.Items.Clear()
 
-        On Error GoTo list
+        On Error GoTo ReadFailed
 
         FNum = FreeFile()
         FileOpen(FNum, SourceFile, OpenMode.Input)
@@ -121,7 +121,7 @@ list_Renamed:
         FileClose(FNum)
 
         Exit Function
-list:
+ReadFailed:
         Select Case Err.Number
             Case 51
                 Err.Clear()
@@ -138,7 +138,7 @@ list:
 
         ToFormList.Items.Clear()
 
-        On Error GoTo list
+        On Error GoTo ReadFailed
 
         FNum = FreeFile()
         FileOpen(FNum, SourceFile, OpenMode.Input)
@@ -156,7 +156,7 @@ list:
         FileClose(FNum)
 
         Exit Function
-list:
+ReadFailed:
         Select Case Err.Number
             Case 51
                 Err.Clear()

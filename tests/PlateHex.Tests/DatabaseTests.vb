@@ -59,7 +59,7 @@ Public Class DatabaseTests
                    Ui.Click(Forms.FormMain.USUnitsOption)
                    Ui.Click(Forms.FormMain.Command2)
                    Ui.Click(Forms.SpecForm.NextButton)
-                   Ui.Click(Forms.Spec2Form.AddColdtoDBButton)
+                   Ui.Click(Forms.Spec2Form.AddPlatetoDBButton)
                    Dim plates As plts = Forms.plts
                    Assert.Equal("English (U.S.) units", plates.UnitofMeasurementsCombo.Text)
                    plates.IDText.Text = "P-11"
