@@ -1,5 +1,3 @@
-Imports FSerializor
-
 Module FuncsModule
     Public T_LatentHeat As Boolean = False
     Public S_LatentHeat As Boolean = False
@@ -12,15 +10,13 @@ Module FuncsModule
     ''' result.
     ''' </summary>
     Function FormatMyNumber(ByVal No As Object, Optional ByVal n_dec As Integer = 4) As String
-        Dim Num As String = Nothing
         If No > 1 Then
-            Num = FormatNumber(No, N_decimal)
+            Return FormatNumber(No, N_decimal)
         ElseIf No < 1 Then
-            Num = Format(No, "Scientific")
+            Return Format(No, "Scientific")
         Else
-            Num = FormatNumber(No, N_decimal)
+            Return FormatNumber(No, N_decimal)
         End If
-        Return Num
     End Function
 
 

@@ -5,11 +5,6 @@ Imports System.IO
 
 Module GeneralModule
     Public Function Save_form_Serialize(ByVal fm As Form, ByVal location As String, ByVal ProjectName As String) As String
-        Dim Output As String = Nothing
-
-
-        Dim General As hexlib.GeneralFuncs.general = Nothing
-
         ' The folder is created first so that Serialise has somewhere to write the file.
         If Directory.Exists(location) = False Then
             Directory.CreateDirectory(location)
@@ -35,13 +30,10 @@ Module GeneralModule
 
         FormSerialisorWithLabels.Serialise(fm, location & "\" & fname & ".phex")
 
-
-        Return Output
+        Return Nothing
     End Function
 
     Public Function Load_form_DeSerialize(ByVal fm As Form, ByVal location As String, ByVal ProjectName As String) As String
-        Dim Output As String = Nothing
-
         ' These suffixes must match the ones in Save_form_Serialize, or a form would read another
         ' form's file.
         Dim fname As String = ProjectName
@@ -58,10 +50,10 @@ Module GeneralModule
         ElseIf fm.Name = "Calc3Form" Then
             fname = ProjectName & "6"
         End If
-        Dim fullname As String = location & "\" & fname.ToString & ".phex"
+        Dim fullname As String = location & "\" & fname & ".phex"
         FormSerialisorWithLabels.Deserialise(fm, fullname)
 
-        Return Output
+        Return Nothing
     End Function
 
 

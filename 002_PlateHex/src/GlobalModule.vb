@@ -30,14 +30,10 @@ Module GlobalModule
     Public DutyUnit As String = Nothing
 
 
-    ''' <summary>
-    ''' Assigning Nothing to a Double gives 0, so these temperatures start at 0 and not at an unset
-    ''' value.
-    ''' </summary>
-    Public TH1 As Double = Nothing
-    Public TH2 As Double = Nothing
-    Public TC1 As Double = Nothing
-    Public TC2 As Double = Nothing
+    Public TH1 As Double = 0
+    Public TH2 As Double = 0
+    Public TC1 As Double = 0
+    Public TC2 As Double = 0
 
     Public EnergyBalanced As Boolean = False
     Public UsingChSpacing As Boolean
@@ -52,8 +48,6 @@ Module GlobalModule
     Public FileIsLoading As Boolean = False
 
     Public Function setunits() As String
-        Dim output As String = Nothing
-
         'Set Units
         If SIUnits = True Then
             MassFlowUnit = "kg/hr"
@@ -91,7 +85,7 @@ Module GlobalModule
             UUnit = "Btu/hr ft2'F"
             DutyUnit = "Btu/hr"
         End If
-        Return output
+        Return Nothing
     End Function
     Public Function CreateNewCase()
 
@@ -158,7 +152,7 @@ Module GlobalModule
         ' text cannot convert to Double, MFH or MFC stays 0 and is reported as missing below.
         On Error Resume Next
 
-        Dim ErrorsPresent As Boolean = Nothing
+        Dim ErrorsPresent As Boolean = False
 
         ' The list is cleared first so that messages from an earlier check do not pile up.
         WarningsForm.ListBox1.Items.Clear()
@@ -283,9 +277,8 @@ Module GlobalModule
             If Spec2Form.NoPlatesText.Text = Nothing Then WarningsForm.ListBox1.Items.Add("Please Enter Number of Plates - Data input 1 (Geometry)") : ErrorsPresent = True
         End If
 
-        ' ErrorsPresent starts as Nothing, which is False, and becomes True only through a flagged
-        ' line. The warnings window is shown with a message count only when something was flagged,
-        ' and hidden otherwise.
+        ' ErrorsPresent becomes True only through a flagged line. The warnings window is shown with
+        ' a message count only when something was flagged, and hidden otherwise.
         If ErrorsPresent = True Then
             WarningsForm.Visible = True
             WarningsForm.CountsLabel.Text = WarningsForm.ListBox1.Items.Count
@@ -302,9 +295,6 @@ Module GlobalModule
     ''' </summary>
     Public Function Get_CSV_Values(ByVal file_name As String, ByVal Corr_name As String, ByRef C As String, ByRef n As String, ByRef m As String, ByRef k As String) As String
 
-        Dim Output As String = Nothing
-
-
         If File.Exists(file_name) Then
 
             Dim values() As String
@@ -314,15 +304,15 @@ Module GlobalModule
                 ' wins. A matching line with fewer than five fields throws.
                 If line.StartsWith(Corr_name & ",") Then
                     values = line.Split(",")
-                    C = values(1).ToString
-                    n = values(2).ToString
-                    m = values(3).ToString
-                    k = values(4).ToString
+                    C = values(1)
+                    n = values(2)
+                    m = values(3)
+                    k = values(4)
                 End If
             Next
         End If
 
-        Return Output
+        Return Nothing
     End Function
 
 End Module

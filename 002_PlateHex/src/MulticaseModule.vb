@@ -1,7 +1,6 @@
 Module MulticaseModule
 
     Public Function AddCaseToGrid(dg As DataGridView, CaseName As String) As String
-        Dim ErrMsg As String = Nothing
         ' The comparison form is shown, or raised if already open, before the grid is filled.
         If MultiCaseDisplayForm.Visible = True Then
             MultiCaseDisplayForm.BringToFront()
@@ -150,15 +149,13 @@ Module MulticaseModule
         dg.Rows.Item(50).Cells(i).Value = SummaryForm.LwLabel.Text & " " & SummaryForm.Label100.Text
         dg.Rows.Item(51).Cells(i).Value = SummaryForm.PassesLabel.Text
         dg.Rows.Item(52).Cells(i).Value = ""
-        ' This path always returns Nothing. A bad row index raises an exception instead of
-        ' producing a message.
-        Return ErrMsg
+        ' A bad row index raises an exception; there is no message to return.
+        Return Nothing
 
     End Function
 
 
     Public Function FormatDataGridView(dg As DataGridView) As String
-        Dim ErrMsg As String = Nothing
         Dim gen As New hexlib.GeneralFuncs.general
 
         Dim i As Integer
@@ -231,7 +228,7 @@ Module MulticaseModule
             Next
 
         End With
-        Return ErrMsg
+        Return Nothing
     End Function
 
 

@@ -17,11 +17,11 @@ Public Class SettingsForm
             UnitSetting = fs.ReadLine()
 
             If UnitSetting = "SI" Then
-                SIUnitsRadioButton.Checked = 1
+                SIUnitsRadioButton.Checked = True
             End If
 
             If UnitSetting = "US" Then
-                USUnitsRadioButton.Checked = 1
+                USUnitsRadioButton.Checked = True
             End If
 
             ' Second line of set.dat; any value other than the three below leaves both flags as

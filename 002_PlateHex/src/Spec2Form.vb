@@ -81,12 +81,12 @@ Partial Class Spec2Form
 
         'Go to Calculations
         '-------------------
-        If TabControl1.SelectedIndex = "0" Then
-            TabControl1.SelectedIndex = "1"
-        ElseIf TabControl1.SelectedIndex = "1" Then
-            TabControl1.SelectedIndex = "2"
-        ElseIf TabControl1.SelectedIndex = "2" Then
-            TabControl1.SelectedIndex = "3"
+        If TabControl1.SelectedIndex = 0 Then
+            TabControl1.SelectedIndex = 1
+        ElseIf TabControl1.SelectedIndex = 1 Then
+            TabControl1.SelectedIndex = 2
+        ElseIf TabControl1.SelectedIndex = 2 Then
+            TabControl1.SelectedIndex = 3
         Else
             'Show average temperatures in Calculations
             '------------------------------------------
@@ -133,15 +133,15 @@ Partial Class Spec2Form
     Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
         On Error Resume Next
         ' Back mirrors Next. From the first tab, or from any index past 3, it returns to SpecForm.
-        If TabControl1.SelectedIndex = "0" Then
+        If TabControl1.SelectedIndex = 0 Then
             Me.Visible = False
             SpecForm.Visible = True
-        ElseIf TabControl1.SelectedIndex = "1" Then
-            TabControl1.SelectedIndex = "0"
-        ElseIf TabControl1.SelectedIndex = "2" Then
-            TabControl1.SelectedIndex = "1"
-        ElseIf TabControl1.SelectedIndex = "3" Then
-            TabControl1.SelectedIndex = "2"
+        ElseIf TabControl1.SelectedIndex = 1 Then
+            TabControl1.SelectedIndex = 0
+        ElseIf TabControl1.SelectedIndex = 2 Then
+            TabControl1.SelectedIndex = 1
+        ElseIf TabControl1.SelectedIndex = 3 Then
+            TabControl1.SelectedIndex = 2
         Else : Me.Visible = False : SpecForm.Visible = True
         End If
 

@@ -209,8 +209,8 @@ Partial Friend Class SummaryForm
 
         ' The header lists company, engineer, project number with description, and comments, each
         ' on its own line.
-        Text1.Text = CStr(FormMain.CompanyText.Text & vbCrLf & "By " & FormMain.EngineerText.Text & vbCrLf _
-                  & FormMain.ProjectNoText.Text & " - " & FormMain.ProjectDescText.Text & vbCrLf & FormMain.CommentsText.Text)
+        Text1.Text = FormMain.CompanyText.Text & vbCrLf & "By " & FormMain.EngineerText.Text & vbCrLf _
+                  & FormMain.ProjectNoText.Text & " - " & FormMain.ProjectDescText.Text & vbCrLf & FormMain.CommentsText.Text
     End Sub
 
     ''' <summary>

@@ -17,7 +17,6 @@ Public Class dbpath
         ' Only a file picked with OK replaces the path; Cancel keeps the box as it was.
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             PathTextBox.Text = OpenFileDialog1.FileName
-            PathTextBox.Text = OpenFileDialog1.FileName
         End If
     End Sub
 

@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports FSerializor.FSerializor
-Imports FSerializor.FSerializor.FSerializor
 Friend Class plts
     Inherits System.Windows.Forms.Form
 
