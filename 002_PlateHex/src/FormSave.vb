@@ -19,7 +19,7 @@ Friend Class FormSave
         Calc3Form.Close()
         comp.Close()
         dbpath.Close()
-        Form11.Close()
+        PlateDimensionsForm.Close()
         exportxls.Close()
         frmAbout.Close()
         import_export.Close()

@@ -33,13 +33,13 @@ Friend Class SoftwareMainForm
     End Sub
 
     Private Sub PlateDimensionsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlateDimensionsMenuItem.Click
-        Form11.Show()
-        Form11.BringToFront()
+        PlateDimensionsForm.Show()
+        PlateDimensionsForm.BringToFront()
     End Sub
 
     Private Sub AcknowledgementsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcknowledgementsMenuItem.Click
-        Form12.Show()
-        Form12.BringToFront()
+        AcknowledgementsForm.Show()
+        AcknowledgementsForm.BringToFront()
     End Sub
 
     Private Sub AboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click

@@ -45,7 +45,7 @@ Partial Class Spec2Form
         Calc3Form.Close()
         comp.Close()
         dbpath.Close()
-        Form11.Close()
+        PlateDimensionsForm.Close()
         exportxls.Close()
         frmAbout.Close()
         import_export.Close()

@@ -124,7 +124,7 @@ Public Class HelperWindowsTests
                    For Each item As ToolStripMenuItem In {Forms.SoftwareMainForm.PlateDimensionsMenuItem, Forms.SoftwareMainForm.AcknowledgementsMenuItem, Forms.SoftwareMainForm.AboutMenuItem}
                        Ui.Click(item)
                    Next
-                   Assert.True(Forms.Form11.Visible And Forms.Form12.Visible)
+                   Assert.True(Forms.PlateDimensionsForm.Visible And Forms.AcknowledgementsForm.Visible)
                    Assert.Same(Forms.SoftwareMainForm, Forms.frmAbout.MdiParent)
                    Assert.Equal("Demo Version " & Forms.FormMain.GetType().Assembly.GetName().Version.ToString(), Forms.frmAbout.VersionLabel.Text)
                    Assert.StartsWith("Copyright © 2005-" & Today.Year, Forms.frmAbout.CopyrightLabel.Text)
@@ -134,9 +134,9 @@ Public Class HelperWindowsTests
     <Fact>
     Public Sub NewProjectClearsTheProjectHeader()
         Ui.Answer = DialogResult.Yes
-        Dim help As Form12 = Nothing
+        Dim help As AcknowledgementsForm = Nothing
         Ui.Run(Sub()
-                   help = Forms.Form12
+                   help = Forms.AcknowledgementsForm
                    help.Show()
                    Ui.Click(Forms.SoftwareMainForm.NewProjectMenuItem)
                    Assert.Equal("", Forms.FormMain.CompanyText.Text)

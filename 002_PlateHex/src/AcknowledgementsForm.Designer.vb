@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form12
+Partial Class AcknowledgementsForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -34,7 +34,7 @@ Partial Class Form12
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form12))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AcknowledgementsForm))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Command1 = New System.Windows.Forms.Button()
         Me.Frame1 = New System.Windows.Forms.GroupBox()
@@ -121,7 +121,7 @@ Partial Class Form12
         Me.Label1.Text = "1.  Shah, R.K., Scubbarao, E. C., Mashelkar, R.A., Heat Transfer Equipment Design" &
     ", 1988, Hemisphere publishing corporation"
         '
-        'Form12
+        'AcknowledgementsForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -134,7 +134,7 @@ Partial Class Form12
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = New System.Drawing.Point(4, 30)
         Me.MaximizeBox = False
-        Me.Name = "Form12"
+        Me.Name = "AcknowledgementsForm"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Text = "Acknowledgements"
         Me.Frame1.ResumeLayout(False)

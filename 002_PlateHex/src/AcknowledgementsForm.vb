@@ -1,4 +1,4 @@
-Friend Class Form12
+Friend Class AcknowledgementsForm
     Inherits System.Windows.Forms.Form
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         On Error Resume Next
@@ -6,7 +6,7 @@ Friend Class Form12
         Me.Visible = False
     End Sub
 
-    Private Sub Form12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub AcknowledgementsForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = SoftwareMainForm
     End Sub
 End Class

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form11
+Partial Class PlateDimensionsForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -33,7 +33,7 @@ Partial Class Form11
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form11))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PlateDimensionsForm))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me._Image1_0 = New System.Windows.Forms.PictureBox()
         CType(Me._Image1_0, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -51,7 +51,7 @@ Partial Class Form11
         Me._Image1_0.TabIndex = 0
         Me._Image1_0.TabStop = False
         '
-        'Form11
+        'PlateDimensionsForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -64,7 +64,7 @@ Partial Class Form11
         Me.Location = New System.Drawing.Point(4, 30)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "Form11"
+        Me.Name = "PlateDimensionsForm"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Text = "Typical Plate Dimensions"
         CType(Me._Image1_0, System.ComponentModel.ISupportInitialize).EndInit()
