@@ -151,21 +151,18 @@ Module PlateCorrelationsModule
                 Correlation_Comment = "N/A"
                 Correlation_has_ViscosityEffect = True
         End Select
-        Dim A As String
         ' The Prandtl line is dropped when the limit is "N/A", but its vbCrLf is still added. For
         ' "Okada" the text reads "...Uses Viscosity Parameter: No", then an empty line, then
         ' "Comments: N/A". For "Talik" the empty line is replaced by "Prandtl Number Limits: 70 <
         ' Pr < 450", with "2.5 < Pr < 5" on the next line.
-        A = "Format: " & Correlation_Correlation & vbCrLf _
+        ' With an unknown key before any successful call, every string field is Nothing and the
+        ' flag is False. The summary then has labels with empty values and "No" for viscosity.
+        Return "Format: " & Correlation_Correlation & vbCrLf _
             & "Beta Availability: " & Correlation_Beta & vbCrLf _
             & "Reynolds Number Limits: " & Correlation_Re_Limit & vbCrLf _
             & "Uses Viscosity Parameter: " & If(Correlation_has_ViscosityEffect = True, "Yes", "No") & vbCrLf _
             & If(Correlation_Pr_Limit = "N/A", "", "Prandtl Number Limits: " & Correlation_Pr_Limit) & vbCrLf _
             & "Comments: " & Correlation_Comment
-
-        ' With an unknown key before any successful call, every string field is Nothing and the
-        ' flag is False. The summary then has labels with empty values and "No" for viscosity.
-        Get_Correlation_info = A
 
     End Function
 End Module

@@ -48,8 +48,8 @@ Public Class SimsForm
             ' order GetDirectories returns them.
             For Each CaseFolder In Directory.GetDirectories(Application.StartupPath & "\Sims\")
 
-                Dim fileInfo As New IO.DirectoryInfo(CaseFolder)
-                Me.CasesListBox.Items.Add(fileInfo.Name)
+                Dim FolderInfo As New IO.DirectoryInfo(CaseFolder)
+                Me.CasesListBox.Items.Add(FolderInfo.Name)
             Next
             CaseNameTextBox.Clear()
         Catch ex As Exception
@@ -63,8 +63,8 @@ Public Class SimsForm
         Dim CaseFolder As String
         For Each CaseFolder In Directory.GetDirectories(Application.StartupPath & "\Sims\")
 
-            Dim fileInfo As New IO.DirectoryInfo(CaseFolder)
-            Me.CasesListBox.Items.Add(fileInfo.Name)
+            Dim FolderInfo As New IO.DirectoryInfo(CaseFolder)
+            Me.CasesListBox.Items.Add(FolderInfo.Name)
         Next
     End Sub
 

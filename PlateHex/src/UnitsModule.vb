@@ -32,7 +32,7 @@ Module UnitsModule
     'Unit prefixes for decimal multiples and sub-multiples of SI units
     Public Unit_Pref_kilo As String = "k"
     Public Unit_Pref_Mega As String = "M"
-    Public Unit_Pref_Gega As String = "G"
+    Public Unit_Pref_Giga As String = "G"
     Public Unit_Pref_Centi As String = "c"
     ''' <summary>
     ''' The milli prefix is the same text as Length_Unit_m, so a lone "m" cannot tell metre from
